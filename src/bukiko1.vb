@@ -1,0 +1,3 @@
+Public Class bukiko1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class kaji1
+
+End Class
