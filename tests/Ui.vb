@@ -29,6 +29,14 @@ Module Ui
         Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(source.Text), 0, 1, 1, DragDropEffects.Move, DragDropEffects.Move))
     End Sub
 
+    ''' <summary>
+    ''' Sets a form's private field as its MouseDown does before the drag starts; the system drag
+    ''' loop waits for a real mouse release, so tests do not enter it.
+    ''' </summary>
+    Sub Hold(f As Form, field As String, c As Control)
+        f.GetType().GetField(field, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, c)
+    End Sub
+
     ''' <summary>Runs a, answers the first message box it opens with the given button, and returns that box's caption.</summary>
     Function Answer(a As Action, Optional button As DialogResult = DialogResult.OK) As String
         Dim caption As String = Nothing
