@@ -1,0 +1,91 @@
+Public Class MenuTests
+    <Fact>
+    Sub SaveThenLoadOrContinueRestoresTheGame()
+        NewGame()
+        IO.File.Delete("/shikohuri/dat.txt")
+        Assert.Equal("セーブデータなし", Answer(Sub() Click(Fm.title.Loadgame)))
+        Fm.main1.sikin.Text = "1234"
+        Kin = 321
+        Buki(0).Name = "初打ち" : Buki(0).WType = "短刀" : Buki(0).AttackP = 180 : Buki(0).WNO = 1
+        Fm.bukiko1.buki0.Text = "初打ち"
+        Fm.kouko1.kou0.Text = "鉄鉱石"
+        YokouLV = 3
+        Assert.Equal("セーブ", Answer(Sub() Click(Fm.main1.save)))
+        Assert.Equal(276, IO.File.ReadAllLines("/shikohuri/dat.txt").Length)
+        Fm.main1.sikin.Text = "0" : Kin = 1 : Buki(0).Name = "" : YokouLV = 1
+        Assert.Equal("ロード", Answer(Sub() Click(Fm.main1.rodo)))
+        Assert.Equal("1234", Fm.main1.sikin.Text)
+        Assert.Equal(321, Kin)
+        Assert.Equal("初打ち", Buki(0).Name)
+        NewGame()
+        Click(Fm.title.Loadgame)
+        Assert.True(Fm.main1.Visible)
+        Assert.Equal(180, Buki(0).AttackP)
+        Assert.Equal("鉄鉱石", Fm.kouko1.kou0.Text)
+        Assert.Equal(3, YokouLV)
+        Fm.kaji1.Show()
+        Assert.True(Fm.kaji1.do35.Enabled)
+    End Sub
+
+    <Fact>
+    Sub SafeMiningYieldsIronAndTheWeekReportMovesTheWeekOn()
+        NewGame()
+        Fm.main1.Show()
+        Hover(Fm.main1)
+        Click(Fm.main1.saikutu)
+        Click(Fm.saikutu1.tetu1)
+        Assert.True(Fm.result.Visible)
+        Hover(Fm.result)
+        Assert.StartsWith("鉄", Fm.result.get1.Text)
+        Assert.True(Fm.kouko1.kou0.Text = "鉄鉱石" Or Fm.sozaiko1.so0.Text = "鉄くず")
+        Click(Fm.result.ok)
+        Assert.Equal("2", Fm.main1.syu.Text)
+        Assert.Equal("-390", Fm.main1.sikin.Text)
+    End Sub
+
+    <Fact>
+    Sub TheWholesalerSellsOreAndMaterialsForMoney()
+        NewGame()
+        Fm.main1.sikin.Text = "5000"
+        Fm.main1.Show()
+        Click(Fm.main1.orosik)
+        Fm.orosi.KList.SelectedIndex = 0
+        Assert.Equal("購入確認", Answer(Sub() Click(Fm.orosi.Kbuy)))
+        Fm.orosi.SList.SelectedIndex = 0
+        Answer(Sub() Click(Fm.orosi.Sbuy))
+        Assert.Equal("鉄鉱石", Fm.kouko1.kou0.Text)
+        Assert.Equal("鉄くず", Fm.sozaiko1.so0.Text)
+        Assert.Equal("10", Fm.sozaiko1.ko0.Text)
+        Assert.Equal("3900", Fm.main1.sikin.Text)
+    End Sub
+
+    <Fact>
+    Sub ExpandingTheFurnaceCostsMoneyAndUnlocksTemperatures()
+        NewGame()
+        Fm.main1.sikin.Text = "15000"
+        Fm.main1.Show()
+        Click(Fm.main1.sisetu)
+        Hover(Fm.kakutyo.youkaku)
+        Click(Fm.kakutyo.youkaku)
+        Assert.Equal(2, YokouLV)
+        Assert.Equal("5000", Fm.main1.sikin.Text)
+        Assert.True(Fm.kaji1.do25.Enabled)
+        Hover(Fm.kakutyo.youkaku)
+        Assert.Equal("資金不足", Answer(Sub() Click(Fm.kakutyo.youkaku)))
+    End Sub
+
+    <Fact>
+    Sub StoresDiscardWhatIsDroppedOnTheBin()
+        NewGame()
+        Fm.main1.Show()
+        Click(Fm.main1.soko)
+        Click(Fm.soko1.kouko)
+        Fm.kouko1.kou0.Text = "鉄鉱石"
+        Drag(Fm.kouko1.kou0, Fm.kouko1.poi)
+        Assert.Equal("", Fm.kouko1.kou0.Text)
+        Fm.sozaiko1.so0.Text = "軽石" : Fm.sozaiko1.ko0.Text = "10"
+        Hold(Fm.sozaiko1, "Btn2", Fm.sozaiko1.ko0)
+        Drag(Fm.sozaiko1.so0, Fm.sozaiko1.poi)
+        Assert.Equal("", Fm.sozaiko1.ko0.Text)
+    End Sub
+End Class
