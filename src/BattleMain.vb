@@ -959,4 +959,111 @@ A1:
             tugi.Enabled = False
         End If
     End Sub
+
+    ''' <summary>
+    ''' One flash of the form for a critical hit, in the pattern of title's critical: White, Yellow,
+    ''' White, then back to Black, after which the timer turns itself off.
+    ''' </summary>
+    Private Sub Critical_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Critical.Tick
+        Select Case C
+            Case 0, 2
+                Me.BackColor = Color.White
+            Case 1
+                Me.BackColor = Color.Yellow
+            Case 3
+                Me.BackColor = Color.Black
+        End Select
+        C += 1
+        If C = 4 Then
+            C = 0
+            Critical.Enabled = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' How long a released spirit (闘気開放) lasts. The release sets J for the player or N for the
+    ''' enemy, and that side gets one of the three boosts, which keep its breath at 100 (wait_Tick)
+    ''' and make its kind of hit critical (DCheck, EDCheck), until the count runs out. The count
+    ''' falls only while Timer runs, so the time is the fight's own, not the time spent choosing.
+    ''' </summary>
+    Private Sub kaihoT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kaihoT.Tick
+        Touki(J, CBoost, KBoost, RBoost)
+        Touki(N, ECBoost, EKBoost, ERBoost)
+        If J = 0 And N = 0 Then kaihoT.Enabled = False
+    End Sub
+
+    Private Sub Touki(ByRef Nokori As Byte, ByRef CB As Boolean, ByRef KB As Boolean, ByRef RB As Boolean)
+        If Nokori = 0 Then Exit Sub
+        If CB = False And KB = False And RB = False Then
+            Randomize()
+            Select Case Int(Rnd() * 3)
+                Case 0 : CB = True
+                Case 1 : KB = True
+                Case Else : RB = True
+            End Select
+        End If
+        If Timer.Enabled Then Nokori -= 1
+        If Nokori = 0 Then
+            CB = False
+            KB = False
+            RB = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 時間を進める starts Timer again where it stopped and the player has nothing to choose: a
+    ''' stagger, or the player's bar left over when the enemy took its stance. 戦闘終了 puts what
+    ''' was won on the week report and opens it: the prize of the arena class, or the ore of the
+    ''' guarded mine, which goes into the ore store as safe mining does. A defeat has set Action 17
+    ''' and the medical fee already. The form is closed, not hidden, so the next fight gets a new
+    ''' default instance.
+    ''' </summary>
+    Private Sub tugi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tugi.Click
+        If tugi.Text = "時間を進める" Then
+            ' Only a bar still to run out moves on. With none, Timer_Tick would carry out the
+            ' player's last move once more.
+            If ready.Width <> 0 Then Timer.Enabled = True
+            Exit Sub
+        End If
+        ' Each mine yields the ore its help text in saikutu1 speaks of.
+        Dim name As String = ""
+        Select Case Action
+            Case 1 : name = "鉄鉱石（レア）"
+            Case 2 : name = "鋼鉄石"
+            Case 3 : name = "ミスリル"
+            Case 4 : name = "オリハルコン"
+            Case 5 : name = "アダマンタイト"
+            Case 6 : name = "クリスタル"
+            Case 7 : name = "黒曜石"
+            Case 8 : name = "極光石"
+            Case 9 : result.syokin.Text = 500
+            Case 10 : result.syokin.Text = 2000
+            Case 11 : result.syokin.Text = 5000
+            Case 12 : result.syokin.Text = 10000
+            Case 13 : result.syokin.Text = 30000
+            Case 14 : result.syokin.Text = 80000
+            Case 15 : result.syokin.Text = 150000
+            Case 16 : result.syokin.Text = 300000
+        End Select
+        If Action <> 17 Then
+            result.get1.Text = ""
+        End If
+        If name <> "" Then
+            result.syokin.Text = 0
+            ' The first empty slot from the top; kouN counts only while N < KouY.
+            For k As Integer = 0 To 15
+                If kouko1.Controls("kou" & k).Text = "" And k < KouY Then
+                    kouko1.Controls("kou" & k).Text = name
+                    result.get1.Text = name
+                    Exit For
+                End If
+            Next
+            If result.get1.Text = "" Then
+                MsgBox("鉱石倉庫がいっぱいなので鉱石を入手できなかった。", MsgBoxStyle.OkOnly, "鉱石容量限界")
+            End If
+        End If
+        result.Show()
+        result.Location = Me.Location
+        Me.Close()
+    End Sub
 End Class

@@ -145,4 +145,57 @@ Partial Public Class battle
         Timer.Enabled = True
     End Sub
 
+    ''' <summary>
+    ''' Steps, dodges and 闘気開放. Timer_Tick carries out the caption once the bar runs out: a step
+    ''' moves the distance, a dodge is held (and regains breath) until the player picks another
+    ''' move, and DCheck and EDCheck read the dodge flags set here.
+    ''' </summary>
+    Private Sub humikomi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles humikomi.Click, tobinoki.Click, huse.Click, humikaihi.Click, yokokaihi.Click, tobikaihi.Click, kaiho.Click
+        Btn = sender
+        Hkaihi = False
+        Humikomikaihi = False
+        Ykaihi = False
+        Tkaihi = False
+        Parii = False
+        Gado = False
+        ' A feint still winding up is cancelled, as in jyoko_Click.
+        If ready.Width <> 0 Then
+            Syohi = 5
+            wait.Enabled = True
+            ready.Width = 0
+            help.Text = namae.Text & "はフェイクをキャンセル！" & vbCrLf & help.Text
+        End If
+        Select Case Btn.Text
+            Case "踏み込み", "飛び退き"
+                ' As for AI's steps, the bar is shorter the faster the player is than the enemy:
+                ' 10 when 瞬敏 is equal, 5 when it is twice the enemy's, never below 1.
+                ready.Width = Int(10 * ESyun / Syun)
+                If ready.Width < 1 Then ready.Width = 1
+                If ready.Width > 10 Then ready.Width = 10
+                If ready.Width = eready.Width Then ready.Width += 1
+                HumiB = False
+            Case "伏せ"
+                Hkaihi = True
+            Case "踏込回避"
+                Humikomikaihi = True
+            Case "横飛回避"
+                Ykaihi = True
+            Case "飛退回避"
+                Tkaihi = True
+            Case "闘気開放"
+                ' The release comes on the next tick.
+                ready.Width = 1
+        End Select
+        ' Nothing else can be chosen while a step or the release is under way, so the release
+        ' cannot be paid for twice. wait_Tick turns the buttons back on once the bar is gone.
+        If ready.Width <> 0 Then
+            ready.BackColor = Color.Cyan
+            ready.Visible = True
+            For Each ctl As Control In Controls
+                If TypeOf ctl Is Button AndAlso ctl IsNot tugi Then ctl.Enabled = False
+            Next
+        End If
+        Timer.Enabled = True
+    End Sub
+
 End Class

@@ -281,6 +281,8 @@ Partial Public Class battle
                         ' sets the opponent's combo count to 0.
                         erengeki.Text = CStr(0)
                         kaihoT.Enabled = True
+                        ' kaihoT keeps a boost on the player while J counts down.
+                        J = 50
                         help.Text = namae.Text + "は自分の体力と引き換えに闘気を開放した！！" + vbCrLf + help.Text
                         '消費なし
                 End Select
@@ -291,8 +293,7 @@ Partial Public Class battle
         If eready.Width <= 0 And Counter = False Then
             eready.Visible = False
             ' These labels must match what AI returns. They differ from the player's button
-            ' labels, for example 前蹴り（弱刺突） against 前蹴り and no line break inside 加速斬. An unmatched
-            ' value does nothing.
+            ' labels: there is no line break inside 加速斬. An unmatched value does nothing.
             Select Case EBtn
                 Case "踏み込み"
                     EHumiB = True
@@ -328,7 +329,7 @@ Partial Public Class battle
                     ESyohi = 5
                     Timer.Enabled = False
                     help.Text = enamae.Text + "は飛び退いた！" + vbCrLf + help.Text
-                Case "弱横斬", "弱縦斬", "強横斬", "強縦斬", "弱刺突", "強刺突", "加速斬（横）", "加速斬（縦）", "超強撃（縦）", "チャージ", "蹴り上げ", "急所突き", "抜刀（強縦）", "抜刀（強横）", "体落とし", "かち上げ", "一閃（強縦）", "前蹴り（弱刺突）", "ブン投げる" '反撃取
+                Case "弱横斬", "弱縦斬", "強横斬", "強縦斬", "弱刺突", "強刺突", "加速斬（横）", "加速斬（縦）", "超強撃（縦）", "チャージ", "蹴り上げ", "急所突き", "抜刀（強縦）", "抜刀（強横）", "体落とし", "かち上げ", "一閃（強縦）", "前蹴り", "ブン投げる" '反撃取
                     ' If the player's bar is still running, ECounter holds back the player's move
                     ' on later ticks.
                     If ready.Width >= 1 Then
@@ -418,6 +419,7 @@ Partial Public Class battle
                     maai.Text = "遠"
                     rengeki.Text = CStr(0)
                     kaihoT.Enabled = True
+                    N = 50
                     help.Text = enamae.Text + "は自分の体力と引き換えに闘気を開放した！！" + vbCrLf + help.Text
                     Timer.Enabled = False
                     '消費なし
