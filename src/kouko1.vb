@@ -63,7 +63,7 @@ Public Class kouko1
                 Case "黒曜石", "黒曜石（レア）"
                     kaji1.MW.Text = Kouseki(12).SWeight
                 Case "極光石"
-                    kaji1.MW.Text = Kouseki(13).SWeight
+                    kaji1.MW.Text = Kouseki(14).SWeight
             End Select
             ' Val reads blank or non-numeric text as 0, e.g. MW "12", S1W "3", S2W "" gives 15.
             kaji1.sumW.Text = Val(kaji1.MW.Text) + Val(kaji1.S1W.Text) + Val(kaji1.S2W.Text)

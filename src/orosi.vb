@@ -111,7 +111,7 @@ Public Class orosi
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so3"
-                                If Val(sozaiko1.ko3.Text) < 90 AndAlso sozaiko1.ko3.Visible = True Then
+                                If Val(sozaiko1.ko3.Text) < 90 Then
                                     sozaiko1.ko3.Text = Val(sozaiko1.ko3.Text) + Ksu
                                     Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                                     main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
@@ -295,9 +295,9 @@ Public Class orosi
                         End Select
                     Else
                         ' Slots are filled in order from so0. so0 and so1 are used whenever their
-                        ' name is blank. From so2 onward a slot is used only when it is also
-                        ' Visible, so the number of visible slots sets how many kinds of material
-                        ' can be held. A new slot starts at Ksu, one lot of 10.
+                        ' name is blank. From so2 onward slot N is used only while N < SozaiY, so
+                        ' SozaiY sets how many kinds of material can be held. A new slot starts at
+                        ' Ksu, one lot of 10.
                         If sozaiko1.so0.Text = "" Then
                             sozaiko1.so0.Text = Sbtn
                             sozaiko1.ko0.Text = Ksu
@@ -310,85 +310,85 @@ Public Class orosi
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so2.Text = "" AndAlso sozaiko1.so2.Visible = True Then
+                        ElseIf sozaiko1.so2.Text = "" AndAlso 2 < SozaiY Then
                             sozaiko1.so2.Text = Sbtn
                             sozaiko1.ko2.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so3.Text = "" AndAlso sozaiko1.so3.Visible = True Then
+                        ElseIf sozaiko1.so3.Text = "" AndAlso 3 < SozaiY Then
                             sozaiko1.so3.Text = Sbtn
                             sozaiko1.ko3.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so4.Text = "" AndAlso sozaiko1.so4.Visible = True Then
+                        ElseIf sozaiko1.so4.Text = "" AndAlso 4 < SozaiY Then
                             sozaiko1.so4.Text = Sbtn
                             sozaiko1.ko4.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so5.Text = "" AndAlso sozaiko1.so5.Visible = True Then
+                        ElseIf sozaiko1.so5.Text = "" AndAlso 5 < SozaiY Then
                             sozaiko1.so5.Text = Sbtn
                             sozaiko1.ko5.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so6.Text = "" AndAlso sozaiko1.so6.Visible = True Then
+                        ElseIf sozaiko1.so6.Text = "" AndAlso 6 < SozaiY Then
                             sozaiko1.so6.Text = Sbtn
                             sozaiko1.ko6.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so7.Text = "" AndAlso sozaiko1.so7.Visible = True Then
+                        ElseIf sozaiko1.so7.Text = "" AndAlso 7 < SozaiY Then
                             sozaiko1.so7.Text = Sbtn
                             sozaiko1.ko7.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so8.Text = "" AndAlso sozaiko1.so8.Visible = True Then
+                        ElseIf sozaiko1.so8.Text = "" AndAlso 8 < SozaiY Then
                             sozaiko1.so8.Text = Sbtn
                             sozaiko1.ko8.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so9.Text = "" AndAlso sozaiko1.so9.Visible = True Then
+                        ElseIf sozaiko1.so9.Text = "" AndAlso 9 < SozaiY Then
                             sozaiko1.so9.Text = Sbtn
                             sozaiko1.ko9.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so10.Text = "" AndAlso sozaiko1.so10.Visible = True Then
+                        ElseIf sozaiko1.so10.Text = "" AndAlso 10 < SozaiY Then
                             sozaiko1.so10.Text = Sbtn
                             sozaiko1.ko10.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so11.Text = "" AndAlso sozaiko1.so11.Visible = True Then
+                        ElseIf sozaiko1.so11.Text = "" AndAlso 11 < SozaiY Then
                             sozaiko1.so11.Text = Sbtn
                             sozaiko1.ko11.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so12.Text = "" AndAlso sozaiko1.so12.Visible = True Then
+                        ElseIf sozaiko1.so12.Text = "" AndAlso 12 < SozaiY Then
                             sozaiko1.so12.Text = Sbtn
                             sozaiko1.ko12.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so13.Text = "" AndAlso sozaiko1.so13.Visible = True Then
+                        ElseIf sozaiko1.so13.Text = "" AndAlso 13 < SozaiY Then
                             sozaiko1.so13.Text = Sbtn
                             sozaiko1.ko13.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so14.Text = "" AndAlso sozaiko1.so14.Visible = True Then
+                        ElseIf sozaiko1.so14.Text = "" AndAlso 14 < SozaiY Then
                             sozaiko1.so14.Text = Sbtn
                             sozaiko1.ko14.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
-                        ElseIf sozaiko1.so15.Text = "" AndAlso sozaiko1.so15.Visible = True Then
+                        ElseIf sozaiko1.so15.Text = "" AndAlso 15 < SozaiY Then
                             sozaiko1.so15.Text = Sbtn
                             sozaiko1.ko15.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)

@@ -154,9 +154,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so3"
-                                ' Here a hidden ko3 also falls to the else branch, which sets it
-                                ' to 99.
-                                If Val(sozaiko1.ko3.Text) < 90 AndAlso sozaiko1.ko3.Visible = True Then
+                                If Val(sozaiko1.ko3.Text) < 90 Then
                                     sozaiko1.ko3.Text = Val(sozaiko1.ko3.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -368,6 +366,7 @@ Public Class saikutu1
                 '武器チェック
                 If bukiAri = True Then
                     Action = 1
+                    ready.Rname.Text = main1.namae.Text
                     ready.Rename.Text = "山賊"
                     ready.RWname.Text = "賊魂"
                     ready.Rebukisyu.Text = "手斧"
