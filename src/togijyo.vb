@@ -13,7 +13,7 @@ Public Class togijyo
         ' A slot counts as holding a weapon unless its Name is "" or "0". bukij becomes True if
         ' any slot holds one, and bukiy if any slot is free. Both can be True at once. If BukiY is
         ' 0, both stay False, so every class and the smithy are refused.
-        For n = 0 To BukiY - 1
+        For n = 0 To Module1.BukiY - 1
             If Buki(n).Name <> "" And Buki(n).Name <> "0" Then
                 bukij = True
             ElseIf Buki(n).Name = "" Or Buki(n).Name = "0" Then
