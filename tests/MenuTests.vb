@@ -75,7 +75,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Sub StoresDiscardWhatIsDroppedOnTheBin()
+    Sub StoresAndTheShelfDiscardWhatIsDroppedOnTheBin()
         NewGame()
         Fm.main1.Show()
         Click(Fm.main1.soko)
@@ -87,5 +87,12 @@ Public Class MenuTests
         Hold(Fm.sozaiko1, "Btn2", Fm.sozaiko1.ko0)
         Drag(Fm.sozaiko1.so0, Fm.sozaiko1.poi)
         Assert.Equal("", Fm.sozaiko1.ko0.Text)
+        Mise(1) = "霞" : Nedan(1) = 50
+        Click(Fm.main1.uridana)
+        Assert.Equal("霞", Fm.misedana.Mbuki1.Text)
+        Hold(Fm.misedana, "Btn", Fm.misedana.Mbuki1)
+        Drag(Fm.misedana.Mbuki1, Fm.misedana.poi)
+        Assert.Equal("", Mise(1))
+        Assert.Equal("", Fm.misedana.Mkati1.Text)
     End Sub
 End Class
