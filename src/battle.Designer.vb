@@ -147,7 +147,7 @@ Partial Class battle
         Me.help.TabIndex = 6
         Me.help.TabStop = False
         'tugi
-        Me.tugi.BackColor = System.Drawing.Color.Transparent
+        Me.tugi.BackColor = System.Drawing.SystemColors.Control
         Me.tugi.Cursor = System.Windows.Forms.Cursors.Hand
         Me.tugi.Enabled = False
         Me.tugi.ForeColor = System.Drawing.Color.Black
@@ -283,7 +283,7 @@ Partial Class battle
         Me.Label9.Text = "攻撃行動"
         Me.Label9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         'jyoko
-        Me.jyoko.BackColor = System.Drawing.Color.Transparent
+        Me.jyoko.BackColor = System.Drawing.SystemColors.Control
         Me.jyoko.Cursor = System.Windows.Forms.Cursors.Hand
         Me.jyoko.ForeColor = System.Drawing.Color.Black
         Me.jyoko.Location = New System.Drawing.Point(16, 234)
@@ -293,7 +293,7 @@ Partial Class battle
         Me.jyoko.Text = "弱横斬"
         Me.jyoko.UseVisualStyleBackColor = False
         'kyoko
-        Me.kyoko.BackColor = System.Drawing.Color.Transparent
+        Me.kyoko.BackColor = System.Drawing.SystemColors.Control
         Me.kyoko.Cursor = System.Windows.Forms.Cursors.Hand
         Me.kyoko.ForeColor = System.Drawing.Color.Black
         Me.kyoko.Location = New System.Drawing.Point(102, 234)
@@ -303,7 +303,7 @@ Partial Class battle
         Me.kyoko.Text = "強横斬"
         Me.kyoko.UseVisualStyleBackColor = False
         'jtate
-        Me.jtate.BackColor = System.Drawing.Color.Transparent
+        Me.jtate.BackColor = System.Drawing.SystemColors.Control
         Me.jtate.Cursor = System.Windows.Forms.Cursors.Hand
         Me.jtate.ForeColor = System.Drawing.Color.Black
         Me.jtate.Location = New System.Drawing.Point(16, 268)
@@ -313,7 +313,7 @@ Partial Class battle
         Me.jtate.Text = "弱縦斬"
         Me.jtate.UseVisualStyleBackColor = False
         'ktate
-        Me.ktate.BackColor = System.Drawing.Color.Transparent
+        Me.ktate.BackColor = System.Drawing.SystemColors.Control
         Me.ktate.Cursor = System.Windows.Forms.Cursors.Hand
         Me.ktate.ForeColor = System.Drawing.Color.Black
         Me.ktate.Location = New System.Drawing.Point(102, 268)
@@ -323,7 +323,7 @@ Partial Class battle
         Me.ktate.Text = "強縦斬"
         Me.ktate.UseVisualStyleBackColor = False
         'jsitotu
-        Me.jsitotu.BackColor = System.Drawing.Color.Transparent
+        Me.jsitotu.BackColor = System.Drawing.SystemColors.Control
         Me.jsitotu.Cursor = System.Windows.Forms.Cursors.Hand
         Me.jsitotu.ForeColor = System.Drawing.Color.Black
         Me.jsitotu.Location = New System.Drawing.Point(16, 302)
@@ -333,7 +333,7 @@ Partial Class battle
         Me.jsitotu.Text = "弱刺突"
         Me.jsitotu.UseVisualStyleBackColor = False
         'ksitotu
-        Me.ksitotu.BackColor = System.Drawing.Color.Transparent
+        Me.ksitotu.BackColor = System.Drawing.SystemColors.Control
         Me.ksitotu.Cursor = System.Windows.Forms.Cursors.Hand
         Me.ksitotu.ForeColor = System.Drawing.Color.Black
         Me.ksitotu.Location = New System.Drawing.Point(102, 302)
@@ -343,7 +343,7 @@ Partial Class battle
         Me.ksitotu.Text = "強刺突"
         Me.ksitotu.UseVisualStyleBackColor = False
         'jfeiku
-        Me.jfeiku.BackColor = System.Drawing.Color.Transparent
+        Me.jfeiku.BackColor = System.Drawing.SystemColors.Control
         Me.jfeiku.Cursor = System.Windows.Forms.Cursors.Hand
         Me.jfeiku.ForeColor = System.Drawing.Color.Black
         Me.jfeiku.Location = New System.Drawing.Point(188, 234)
@@ -353,7 +353,7 @@ Partial Class battle
         Me.jfeiku.Text = "弱フェイク"
         Me.jfeiku.UseVisualStyleBackColor = False
         'kfeiku
-        Me.kfeiku.BackColor = System.Drawing.Color.Transparent
+        Me.kfeiku.BackColor = System.Drawing.SystemColors.Control
         Me.kfeiku.Cursor = System.Windows.Forms.Cursors.Hand
         Me.kfeiku.ForeColor = System.Drawing.Color.Black
         Me.kfeiku.Location = New System.Drawing.Point(188, 285)
@@ -373,7 +373,7 @@ Partial Class battle
         Me.Label11.Text = "回避行動"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         'humikaihi
-        Me.humikaihi.BackColor = System.Drawing.Color.Transparent
+        Me.humikaihi.BackColor = System.Drawing.SystemColors.Control
         Me.humikaihi.Cursor = System.Windows.Forms.Cursors.Hand
         Me.humikaihi.ForeColor = System.Drawing.Color.Black
         Me.humikaihi.Location = New System.Drawing.Point(311, 234)
@@ -383,7 +383,7 @@ Partial Class battle
         Me.humikaihi.Text = "踏込回避"
         Me.humikaihi.UseVisualStyleBackColor = False
         'yokokaihi
-        Me.yokokaihi.BackColor = System.Drawing.Color.Transparent
+        Me.yokokaihi.BackColor = System.Drawing.SystemColors.Control
         Me.yokokaihi.Cursor = System.Windows.Forms.Cursors.Hand
         Me.yokokaihi.ForeColor = System.Drawing.Color.Black
         Me.yokokaihi.Location = New System.Drawing.Point(311, 268)
@@ -393,7 +393,7 @@ Partial Class battle
         Me.yokokaihi.Text = "横飛回避"
         Me.yokokaihi.UseVisualStyleBackColor = False
         'tobikaihi
-        Me.tobikaihi.BackColor = System.Drawing.Color.Transparent
+        Me.tobikaihi.BackColor = System.Drawing.SystemColors.Control
         Me.tobikaihi.Cursor = System.Windows.Forms.Cursors.Hand
         Me.tobikaihi.ForeColor = System.Drawing.Color.Black
         Me.tobikaihi.Location = New System.Drawing.Point(311, 302)
@@ -403,7 +403,7 @@ Partial Class battle
         Me.tobikaihi.Text = "飛退回避"
         Me.tobikaihi.UseVisualStyleBackColor = False
         'humikomi
-        Me.humikomi.BackColor = System.Drawing.Color.Transparent
+        Me.humikomi.BackColor = System.Drawing.SystemColors.Control
         Me.humikomi.Cursor = System.Windows.Forms.Cursors.Hand
         Me.humikomi.ForeColor = System.Drawing.Color.Black
         Me.humikomi.Location = New System.Drawing.Point(416, 234)
@@ -413,7 +413,7 @@ Partial Class battle
         Me.humikomi.Text = "踏み込み"
         Me.humikomi.UseVisualStyleBackColor = False
         'huse
-        Me.huse.BackColor = System.Drawing.Color.Transparent
+        Me.huse.BackColor = System.Drawing.SystemColors.Control
         Me.huse.Cursor = System.Windows.Forms.Cursors.Hand
         Me.huse.ForeColor = System.Drawing.Color.Black
         Me.huse.Location = New System.Drawing.Point(416, 268)
@@ -423,7 +423,7 @@ Partial Class battle
         Me.huse.Text = "伏せ"
         Me.huse.UseVisualStyleBackColor = False
         'tobinoki
-        Me.tobinoki.BackColor = System.Drawing.Color.Transparent
+        Me.tobinoki.BackColor = System.Drawing.SystemColors.Control
         Me.tobinoki.Cursor = System.Windows.Forms.Cursors.Hand
         Me.tobinoki.Enabled = False
         Me.tobinoki.ForeColor = System.Drawing.Color.Black
@@ -434,7 +434,7 @@ Partial Class battle
         Me.tobinoki.Text = "飛び退き"
         Me.tobinoki.UseVisualStyleBackColor = False
         'toku3
-        Me.toku3.BackColor = System.Drawing.Color.Transparent
+        Me.toku3.BackColor = System.Drawing.SystemColors.Control
         Me.toku3.Cursor = System.Windows.Forms.Cursors.Hand
         Me.toku3.Enabled = False
         Me.toku3.ForeColor = System.Drawing.Color.Black
@@ -445,7 +445,7 @@ Partial Class battle
         Me.toku3.Text = "特殊３"
         Me.toku3.UseVisualStyleBackColor = False
         'toku4
-        Me.toku4.BackColor = System.Drawing.Color.Transparent
+        Me.toku4.BackColor = System.Drawing.SystemColors.Control
         Me.toku4.Cursor = System.Windows.Forms.Cursors.Hand
         Me.toku4.Enabled = False
         Me.toku4.ForeColor = System.Drawing.Color.Black
@@ -456,7 +456,7 @@ Partial Class battle
         Me.toku4.Text = "特殊４"
         Me.toku4.UseVisualStyleBackColor = False
         'toku2
-        Me.toku2.BackColor = System.Drawing.Color.Transparent
+        Me.toku2.BackColor = System.Drawing.SystemColors.Control
         Me.toku2.Cursor = System.Windows.Forms.Cursors.Hand
         Me.toku2.Enabled = False
         Me.toku2.ForeColor = System.Drawing.Color.Black
@@ -467,7 +467,7 @@ Partial Class battle
         Me.toku2.Text = "特殊２"
         Me.toku2.UseVisualStyleBackColor = False
         'toku1
-        Me.toku1.BackColor = System.Drawing.Color.Transparent
+        Me.toku1.BackColor = System.Drawing.SystemColors.Control
         Me.toku1.Cursor = System.Windows.Forms.Cursors.Hand
         Me.toku1.Enabled = False
         Me.toku1.ForeColor = System.Drawing.Color.Black
@@ -669,7 +669,7 @@ Partial Class battle
         Me.AITimer.Enabled = True
         Me.AITimer.Interval = 99
         'kaiho
-        Me.kaiho.BackColor = System.Drawing.Color.Transparent
+        Me.kaiho.BackColor = System.Drawing.SystemColors.Control
         Me.kaiho.Cursor = System.Windows.Forms.Cursors.Hand
         Me.kaiho.Enabled = False
         Me.kaiho.ForeColor = System.Drawing.Color.Black

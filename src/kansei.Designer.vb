@@ -401,6 +401,7 @@ Partial Class kansei
         '
         'tekito
         '
+        Me.tekito.BackColor = System.Drawing.SystemColors.Control
         Me.tekito.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.tekito.Location = New System.Drawing.Point(166, 328)
         Me.tekito.Name = "tekito"
@@ -411,6 +412,7 @@ Partial Class kansei
         '
         'sippai
         '
+        Me.sippai.BackColor = System.Drawing.SystemColors.Control
         Me.sippai.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.sippai.Location = New System.Drawing.Point(166, 368)
         Me.sippai.Name = "sippai"
