@@ -932,7 +932,7 @@ A1:
         ' is on, no stagger bar is showing and the fight goes on, which is the state where the
         ' player still has to choose an action.
         If Timer.Enabled = False Then
-            If Wkind <> 5 Then
+            If Wkind <> 5 OrElse Battou = True Then
                 If jyoko.Enabled = True AndAlso ready.Width <> 0 Then
                     tugi.Enabled = True
                 ElseIf jyoko.Enabled = False Then
@@ -943,8 +943,8 @@ A1:
                     tugi.Enabled = False
                 End If
             Else
-                ' Wkind 5 uses toku1 as the probe instead of jyoko, because jyoko stays disabled
-                ' while Battou is False.
+                ' Wkind 5 uses toku1 as the probe instead of jyoko while Battou is False, because
+                ' jyoko stays disabled until the blade is drawn.
                 If toku1.Enabled = True AndAlso ready.Width <> 0 Then
                     tugi.Enabled = True
                 ElseIf toku1.Enabled = False Then

@@ -212,9 +212,9 @@ Partial Public Class battle
                             ' A reflex dodge is only possible for a defender with at least 70
                             ' breath.
                             If CDbl(ekokyu.Text) >= 70 Then
-                                ' Int drops the fraction before the table. A ratio of 1.7 counts
-                                ' as 1 and gives Ahan 2. A ratio of 2 or more gives 6.
-                                Dim Hiritu As Double = Int(ESyun / Syun)
+                                ' The speed ratio picks the tier: 1.7 gives Ahan 5, and more than
+                                ' 1.8 gives 6.
+                                Dim Hiritu As Double = ESyun / Syun
                                 Dim Ahan As Integer
                                 Select Case Hiritu
                                     Case Is <= 0
@@ -360,7 +360,7 @@ Partial Public Class battle
                         ' Same reflex check as the player's feint, with the speed ratio turned the
                         ' other way round.
                         If CDbl(kokyu.Text) >= 70 Then
-                            Dim Hiritu As Double = Int(Syun / ESyun)
+                            Dim Hiritu As Double = Syun / ESyun
                             Dim Ahan As Integer
                             Select Case Hiritu
                                 Case Is <= 0

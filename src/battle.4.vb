@@ -61,11 +61,11 @@ Partial Public Class battle
                 AI = EBtn
                 Exit Function
             ElseIf Val(ekokyu.Text) < 30 And Val(ehp.Text) > 1 Then
-                If Val(ehp.Text) < Val(ehp.Text) / 10 Then
+                If Val(ehp.Text) < EHpwariai * 10 Then
                     AI = "闘気開放"
                 ElseIf ready.BackColor = Color.Pink And ready.Width > 20 Then
                     AI = "闘気開放"
-                ElseIf Val(hp.Text) < Val(hp.Text) / 20 And Val(kokyu.Text) < 10 Then
+                ElseIf Val(hp.Text) < Hpwariai * 5 And Val(kokyu.Text) < 10 Then
                     AI = "闘気開放"
                 ElseIf CBoost = True Or KBoost = True Or RBoost = True Then
                     AI = "闘気開放"
@@ -354,7 +354,7 @@ Partial Public Class battle
                                 End Select
                         End Select
                     End If
-                ElseIf EWkind = 5 And Battou = False Then
+                ElseIf EWkind = 5 And EBattou = False Then
                     'フェイク
                     k = Int(Rnd() * 4) + 1
                     If k = 1 Then

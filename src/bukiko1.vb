@@ -34,8 +34,9 @@ Public Class bukiko1
     ''' broken one.
     ''' </summary>
     Private Sub poi_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop, narabe.DragDrop
-        ' Empty slots are skipped.
-        If Btn.Text <> "" Then
+        ' Empty slots are skipped, and so are drops that do not carry the held weapon's name, which
+        ' come from elsewhere than a weapon label.
+        If Btn IsNot Nothing AndAlso Btn.Text <> "" AndAlso e.Data.GetData(GetType(String)) = Btn.Text Then
             Dim N As Integer = Val(Mid(Btn.Name, 5))
             If DirectCast(sender, Label).Text = "売棚に並べる" Then
                 Dim j As Byte

@@ -19,9 +19,9 @@ Public Class kakutyo
         Btn = CType(sender, Label)
         Select Case Btn.Text
             Case "戻る"
-                ' Weekly upkeep is 100 per furnace level plus 10 per level of each store. For
-                ' example, levels 1, 3, 2, 2, 2 give 100 + 30 + 20 + 20 + 20 = 190.
-                main1.ijihi.Text = YokouLV * 100 + BukiY * 10 + KouY * 10 + SozaiY * 10 + UriY * 10
+                ' Weekly upkeep is the furnace's current upkeep in ygijihi plus 10 per level of each
+                ' store. For example, levels 1, 3, 2, 2, 2 give 100 + 30 + 20 + 20 + 20 = 190.
+                main1.ijihi.Text = Val(ygijihi.Text) + BukiY * 10 + KouY * 10 + SozaiY * 10 + UriY * 10
                 main1.Show()
                 ' Moves main1 to this window's position, so the swap between screens does not make
                 ' the window jump.

@@ -78,7 +78,7 @@ Public Class kansei
     Private Sub tekito_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tekito.Click
         ' Randomize seeds from the timer, so the names differ between runs.
         Randomize()
-        Dim pick As Single = Int(Rnd(10) * 30)
+        Dim pick As Single = Int(Rnd(10) * 32)
         If pick = 0 Then
             Wname.Text = KBukisyu.Text & "イグシャス"
         ElseIf pick = 1 Then

@@ -30,8 +30,8 @@ Public Class kouko1
 
     Private Sub poi_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop
         ' The ore the forge is using is never discarded; discarding empties the label text rather
-        ' than removing the label.
-        If kaji1.mainstone.Text <> Btn.Text Then
+        ' than removing the label. Only a drop carrying the held label's text is that label's drag.
+        If Btn IsNot Nothing AndAlso e.Data.GetData(GetType(String)) = Btn.Text AndAlso kaji1.mainstone.Text <> Btn.Text Then
             Btn.Text = ""
         End If
     End Sub
@@ -42,8 +42,8 @@ Public Class kouko1
     ''' the drop target.
     ''' </summary>
     Private Sub kou0_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles kou0.DragDrop, kou1.DragDrop, kou2.DragDrop, kou3.DragDrop, kou4.DragDrop, kou5.DragDrop, kou6.DragDrop, kou7.DragDrop, kou8.DragDrop, kou9.DragDrop, kou10.DragDrop, kou11.DragDrop, kou12.DragDrop, kou13.DragDrop, kou14.DragDrop, kou15.DragDrop
-        ' Skips labels emptied by discarding.
-        If Btn.Text <> "" Then
+        ' Skips labels emptied by discarding, and drops that do not carry the held label's text.
+        If Btn IsNot Nothing AndAlso Btn.Text <> "" AndAlso e.Data.GetData(GetType(String)) = Btn.Text Then
             kaji1.mainstone.Text = Btn.Text
             ' The plain and rare forms of each ore share the weight of one Kouseki entry. Text
             ' matching no case leaves MW unchanged.

@@ -210,7 +210,7 @@ Partial Public Class main1
                 ' The save and load branches each build this same path. The two must stay
                 ' identical, or a load will not find what a save wrote.
                 Dim F1ptah As String
-                F1ptah = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+                F1ptah = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
                 ' CreateDirectory does nothing when the folder already exists. Because it runs
                 ' before the prompt, the folder is created even when the user cancels.
                 Directory.CreateDirectory(F1ptah & "\shikohuri")
@@ -406,7 +406,7 @@ Partial Public Class main1
                 End If
             Case "ロード"
                 Dim F1ptah As String
-                F1ptah = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+                F1ptah = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
                 ' The folder is created here as well, so it exists after a load attempt even when
                 ' no save file is found.
                 Directory.CreateDirectory(F1ptah & "\shikohuri")
@@ -593,10 +593,10 @@ Partial Public Class main1
                             Me.Label17.Visible = False
                             Me.clear.Visible = False
                         End If
-                        ' A loaded True flag makes the god control in togijyo visible, and kobitF
+                        ' The loaded godF shows or hides the god control in togijyo, and kobitF
                         ' does the same for the kobit control in saikutu1.
-                        If godF Then togijyo.god.Visible = True
-                        If kobitF Then saikutu1.kobit.Visible = True
+                        togijyo.god.Visible = godF
+                        saikutu1.kobit.Visible = kobitF
                         ' BukiY sets how many weapon slots are visible: slots 0 to BukiY-1 are
                         ' shown and the rest hidden. For example, a BukiY of 5 shows buki0 to
                         ' buki4 and hides buki5 to buki15. Only 3 to 16 are handled. Any other

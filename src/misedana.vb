@@ -1,9 +1,9 @@
 Public Class misedana
 
     ''' <summary>
-    ''' Set only by the weapon labels' MouseDown handler and read by the discard label's DragDrop,
-    ''' so it always holds the last label pressed. DoDragDrop blocks until that drag ends, so a drop
-    ''' on the discard label sees the label that started the same drag.
+    ''' Set only by the weapon labels' MouseDown handler and read by the discard label's DragDrop.
+    ''' DoDragDrop blocks until that drag ends, so a drop on the discard label sees the label that
+    ''' started the same drag; after it, Btn is Nothing, so a drop from elsewhere discards nothing.
     ''' </summary>
     Private Btn As System.Windows.Forms.Label
 
@@ -278,7 +278,7 @@ Public Class misedana
 
     Private Sub poi_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop
         'オブジェクト内にドロップされた時の処理
-        If Btn.Text <> "" Then
+        If Btn IsNot Nothing AndAlso Btn.Text <> "" Then
             Dim s As String
             s = Btn.Name
             ' Matches the control's Name string, so each case must equal the Name the designer
@@ -383,6 +383,7 @@ Public Class misedana
         Btn = sender
         'クリックされた時の処理
         Btn.DoDragDrop(Btn.Text, DragDropEffects.Move)
+        Btn = Nothing
     End Sub
 
     ''' <summary>

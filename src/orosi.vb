@@ -31,8 +31,8 @@ Public Class orosi
                     MsgBox("資金が足りないので鉱石を購入できません。", MsgBoxStyle.OkOnly, "資金不足")
                 Else
                     Dim sozai As String = ""
-                    ' A material purchase is always one lot of 10, and it is charged the lot price
-                    ' shown in Sne.
+                    ' A material purchase is one lot of 10, and it is charged the lot price shown
+                    ' in Sne, or its share for the units that fit.
                     Dim Ksu As Integer = 10
 
                     ' SList.Text is the selected item's text. It is compared with the text of the
@@ -69,20 +69,20 @@ Public Class orosi
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                 Else
                                     ' Clamp branch for the first slot: the count is forced to 99
-                                    ' and the whole lot price in Sne is still deducted. At 95,
-                                    ' only 4 more fit, yet the full price for ten is charged.
+                                    ' and only the part of the lot that fits is charged. At 95,
+                                    ' 4 more fit, so four tenths of the lot price are deducted.
                                     Ksu = 99 - Val(sozaiko1.ko0.Text)
                                     sozaiko1.ko0.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so1"
                                 ' Slots 1 to 15 test the current count against 90 instead of the
                                 ' sum. Counts up to 89 take the full lot (89 + 10 = 99). Counts
-                                ' from 90 to 99 take the clamp branch, which sets 99 and still
-                                ' charges the full lot price, even when the count was already 99.
+                                ' from 90 to 99 take the clamp branch, which sets 99 and charges
+                                ' only for the units that fit, nothing when the count was 99.
                                 If Val(sozaiko1.ko1.Text) < 90 Then
                                     sozaiko1.ko1.Text = Val(sozaiko1.ko1.Text) + Ksu
                                     Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
@@ -91,8 +91,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko1.Text)
                                     sozaiko1.ko1.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -105,8 +105,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko2.Text)
                                     sozaiko1.ko2.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -119,8 +119,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko3.Text)
                                     sozaiko1.ko3.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -133,8 +133,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko4.Text)
                                     sozaiko1.ko4.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -147,8 +147,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko5.Text)
                                     sozaiko1.ko5.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -161,8 +161,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko6.Text)
                                     sozaiko1.ko6.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -175,8 +175,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko7.Text)
                                     sozaiko1.ko7.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -189,8 +189,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko8.Text)
                                     sozaiko1.ko8.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -203,8 +203,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko9.Text)
                                     sozaiko1.ko9.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -217,8 +217,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko10.Text)
                                     sozaiko1.ko10.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -231,8 +231,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko11.Text)
                                     sozaiko1.ko11.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -245,8 +245,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko12.Text)
                                     sozaiko1.ko12.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -259,8 +259,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko13.Text)
                                     sozaiko1.ko13.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -273,8 +273,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko14.Text)
                                     sozaiko1.ko14.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
@@ -287,8 +287,8 @@ Public Class orosi
                                 Else
                                     Ksu = 99 - Val(sozaiko1.ko15.Text)
                                     sozaiko1.ko15.Text = 99
-                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
-                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
+                                    Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text) * Ksu / 10
+                                    main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text) * Ksu / 10
                                     MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If

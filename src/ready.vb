@@ -281,7 +281,7 @@ Public Class ready
         Dim F As Boolean = False
 
         ' With no selection the index is -1, so the loop does not run.
-        For I As Byte = 0 To Wselect.SelectedIndex
+        For I As Integer = 0 To Wselect.SelectedIndex
             If Wselect.Text = Wselect.Items(I) Then
                 F = True
                 Exit For

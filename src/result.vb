@@ -3,10 +3,11 @@ Public Class result
     Dim PMsa As Integer
     Dim PMtisa As Integer
     ''' <summary>
-    ''' Applies the figures saved when the report was built. Fame change is added before clamping,
-    ''' so fame never drops below 0.
+    ''' Applies the figures saved when the report was built, building it first if no mouse move
+    ''' has yet. Fame change is added before clamping, so fame never drops below 0.
     ''' </summary>
     Private Sub ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ok.Click
+        If F = False Then result_MouseMove(Me, Nothing)
         main1.sikin.Text = Val(main1.sikin.Text) + PMsa
         main1.timeido.Text = Val(main1.timeido.Text) + PMtisa
         If Val(main1.timeido.Text) < 0 Then
@@ -37,8 +38,8 @@ Public Class result
         help.Text = "収支の確認が済んだらここをクリックしてメインメニューに戻ります。"
     End Sub
     ''' <summary>
-    ''' The report is built on the first mouse move over the form, not on load. F stops later moves
-    ''' from rerolling sales and clearing shelves again.
+    ''' The report is built on the first mouse move over the form, or by ok_Click when none came,
+    ''' not on load. F stops later moves from rerolling sales and clearing shelves again.
     ''' </summary>
     Private Sub result_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         help.Text = "週末の収支確認です。確認が終わったら右下の「確認終了」をクリックしてください。"

@@ -131,10 +131,10 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so1"
-                                ' From so1 on, a count below 90 takes the full 1 to 10 found. At
-                                ' 90 or above the count is set to 99 and num2 becomes the
-                                ' difference, so 93 held gives 6.
-                                If Val(sozaiko1.ko1.Text) < 90 Then
+                                ' From so1 on, the same sum test as so0: what fits is taken in
+                                ' full. Over 99 the count is set to 99 and num2 becomes the
+                                ' difference, so 93 held and 8 found gives 6.
+                                If Val(sozaiko1.ko1.Text) + num2 <= 99 Then
                                     sozaiko1.ko1.Text = Val(sozaiko1.ko1.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -144,7 +144,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so2"
-                                If Val(sozaiko1.ko2.Text) < 90 Then
+                                If Val(sozaiko1.ko2.Text) + num2 <= 99 Then
                                     sozaiko1.ko2.Text = Val(sozaiko1.ko2.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -154,7 +154,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so3"
-                                If Val(sozaiko1.ko3.Text) < 90 Then
+                                If Val(sozaiko1.ko3.Text) + num2 <= 99 Then
                                     sozaiko1.ko3.Text = Val(sozaiko1.ko3.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -164,7 +164,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so4"
-                                If Val(sozaiko1.ko4.Text) < 90 Then
+                                If Val(sozaiko1.ko4.Text) + num2 <= 99 Then
                                     sozaiko1.ko4.Text = Val(sozaiko1.ko4.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -174,7 +174,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so5"
-                                If Val(sozaiko1.ko5.Text) < 90 Then
+                                If Val(sozaiko1.ko5.Text) + num2 <= 99 Then
                                     sozaiko1.ko5.Text = Val(sozaiko1.ko5.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -184,7 +184,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so6"
-                                If Val(sozaiko1.ko6.Text) < 90 Then
+                                If Val(sozaiko1.ko6.Text) + num2 <= 99 Then
                                     sozaiko1.ko6.Text = Val(sozaiko1.ko6.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -194,7 +194,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so7"
-                                If Val(sozaiko1.ko7.Text) < 90 Then
+                                If Val(sozaiko1.ko7.Text) + num2 <= 99 Then
                                     sozaiko1.ko7.Text = Val(sozaiko1.ko7.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -204,7 +204,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so8"
-                                If Val(sozaiko1.ko8.Text) < 90 Then
+                                If Val(sozaiko1.ko8.Text) + num2 <= 99 Then
                                     sozaiko1.ko8.Text = Val(sozaiko1.ko8.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -214,7 +214,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so9"
-                                If Val(sozaiko1.ko9.Text) < 90 Then
+                                If Val(sozaiko1.ko9.Text) + num2 <= 99 Then
                                     sozaiko1.ko9.Text = Val(sozaiko1.ko9.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -224,7 +224,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so10"
-                                If Val(sozaiko1.ko10.Text) < 90 Then
+                                If Val(sozaiko1.ko10.Text) + num2 <= 99 Then
                                     sozaiko1.ko10.Text = Val(sozaiko1.ko10.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -234,7 +234,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so11"
-                                If Val(sozaiko1.ko11.Text) < 90 Then
+                                If Val(sozaiko1.ko11.Text) + num2 <= 99 Then
                                     sozaiko1.ko11.Text = Val(sozaiko1.ko11.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -244,7 +244,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so12"
-                                If Val(sozaiko1.ko12.Text) < 90 Then
+                                If Val(sozaiko1.ko12.Text) + num2 <= 99 Then
                                     sozaiko1.ko12.Text = Val(sozaiko1.ko12.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -254,7 +254,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so13"
-                                If Val(sozaiko1.ko13.Text) < 90 Then
+                                If Val(sozaiko1.ko13.Text) + num2 <= 99 Then
                                     sozaiko1.ko13.Text = Val(sozaiko1.ko13.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -264,7 +264,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so14"
-                                If Val(sozaiko1.ko14.Text) < 90 Then
+                                If Val(sozaiko1.ko14.Text) + num2 <= 99 Then
                                     sozaiko1.ko14.Text = Val(sozaiko1.ko14.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else
@@ -274,7 +274,7 @@ Public Class saikutu1
                                     MsgBox("素材倉庫には同じ種類の素材を１００個以上持てないので、全ての素材を入手できなかった。", MsgBoxStyle.OkOnly, "素材倉庫容量限界")
                                 End If
                             Case "so15"
-                                If Val(sozaiko1.ko15.Text) < 90 Then
+                                If Val(sozaiko1.ko15.Text) + num2 <= 99 Then
                                     sozaiko1.ko15.Text = Val(sozaiko1.ko15.Text) + num2
                                     result.get1.Text = name & Str(num2)
                                 Else

@@ -27,8 +27,8 @@ Public Class sozaiko1
 
     Private Sub poi_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop
         ' A material is discarded only when it is in neither forge slot. Clearing both the name
-        ' and count labels empties the row.
-        If kaji1.sub1.Text <> Btn.Text Then
+        ' and count labels empties the row. Btn2 is Nothing outside a drag from a material label.
+        If Btn2 IsNot Nothing AndAlso kaji1.sub1.Text <> Btn.Text Then
             If kaji1.sub2.Text <> Btn.Text Then
                 Btn.Text = ""
                 Btn2.Text = ""
@@ -38,6 +38,8 @@ Public Class sozaiko1
 
     Private Sub so0_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles so0.DragDrop, so1.DragDrop, so2.DragDrop, so3.DragDrop, so4.DragDrop, so5.DragDrop, so6.DragDrop, so7.DragDrop, so8.DragDrop, so9.DragDrop, so10.DragDrop, so11.DragDrop, so12.DragDrop, so13.DragDrop, so14.DragDrop, so15.DragDrop
         '最初から捨ててドラッグは条件で省ける
+        ' Btn2 is Nothing outside a drag from a material label, so a drop from elsewhere is ignored.
+        If Btn2 Is Nothing Then Exit Sub
         If Btn.Text <> "" AndAlso kaji1.sub1.Text <> Btn.Text AndAlso kaji1.sub2.Text <> Btn.Text Then
             Dim P As Integer
             ' SSub 0 fills the first forge slot and 1 fills the second. Any other value also fills
@@ -126,8 +128,9 @@ Public Class sozaiko1
                 Btn2 = ko15
         End Select
         ' The drop handlers read Btn and Btn2, which this handler sets, rather than the dragged
-        ' data. Btn2 must be assigned before the drag starts.
+        ' data. Btn2 must be assigned before the drag starts, and is cleared once it ends.
         Btn.DoDragDrop(Btn.Text, DragDropEffects.Move)  'DoDragDropでデータの移動　文字列を引数指定で移動
+        Btn2 = Nothing
     End Sub
 
     Private Sub poi_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragEnter

@@ -66,10 +66,10 @@ Public Class title
         ' missing and only the message box is shown.
         Timer.Enabled = False
 
-        ' The save is looked up under the Program Files folder reported by the runtime, with
-        ' "\shikohuri\dat.txt" appended. The code that writes the save has to resolve the same
-        ' path. For a 32-bit process on 64-bit Windows this is the "(x86)" folder.
-        Dim pfn As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
+        ' The save is looked up under the user's application data folder reported by the runtime,
+        ' with "\shikohuri\dat.txt" appended. The code that writes the save has to resolve the
+        ' same path.
+        Dim pfn As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 
         ' A missing file is the only case checked up front. If a numeric line holds text that CLng
         ' cannot convert, CLng throws InvalidCastException. Fields assigned before that point keep

@@ -36,9 +36,7 @@ Public Class BattleTests
     <Fact>
     Sub AttacksMissOnTheRightDodgeOrOutOfReachAndAGuardLessensThem()
         NewGame()
-        EParaSet(EData)
-        Buki(0) = New Weapon With {.Name = "試し剣", .WType = "長剣", .AttackP = 200, .Jyuryo = 2, .Taikyu = 9}
-        Dim b = StartFight(Fm.togijyo.tobiiri)
+        Dim b = Fight(Fm.togijyo.tobiiri)
         Click(b.jyoko)
         ' The player's 弱横斬 with a longsword, which reaches 近 but not 中.
         Assert.True(Check(b, "DCheck", 4, "近") > 0)
@@ -70,10 +68,8 @@ Public Class BattleTests
     <Fact>
     Sub AWinAtAGuardedMinePutsItsOreInTheStoreAndOnTheReport()
         NewGame()
-        EParaSet(EData)
-        Buki(0) = New Weapon With {.Name = "試し剣", .WType = "長剣", .AttackP = 200, .Jyuryo = 2, .Taikyu = 9}
         Fm.result.get1.Text = "鉄くず 3"
-        Dim b = StartFight(Fm.saikutu1.tetu2)
+        Dim b = Fight(Fm.saikutu1.tetu2)
         b.ehp.Text = 0
         Tick(b.wait)
         Click(b.tugi)
@@ -81,9 +77,45 @@ Public Class BattleTests
         Assert.Equal("鉄鉱石（レア）", Fm.result.get1.Text)
         Assert.Equal("0", Fm.result.syokin.Text)
     End Sub
+
+    <Fact>
+    Sub ADrawnKatanaWaitsForTheNextMove()
+        NewGame()
+        Dim b = Fight(Fm.togijyo.tobiiri, "刀")
+        SetField(b, "Battou", True)
+        Tick(b.wait)
+        Tick(b.effect)
+        Assert.True(b.jyoko.Enabled)
+        Assert.False(b.toku1.Enabled)
+        Assert.False(b.tugi.Enabled)
+    End Sub
+
+    <Fact>
+    Sub TheEnemyReleasesItsSpiritWhenLowAndItsSheathedKatanaStillChooses()
+        NewGame()
+        Dim b = Fight(Fm.togijyo.tobiiri)
+        Dim AI = Function() GetType(battle).GetMethod("AI", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(b, Nothing)
+        b.eready.Width = 0 : b.ready.Width = 0
+        ' Its own HP under a tenth, or the player's under a twentieth with the player's breath under 10.
+        b.ekokyu.Text = 20 : b.ehp.Text = b.EHpwariai * 10 - 1
+        Assert.Equal("闘気開放", AI())
+        b.ehp.Text = b.EHpwariai * 100 : b.kokyu.Text = 5 : b.hp.Text = b.Hpwariai * 5 - 1
+        Assert.Equal("闘気開放", AI())
+        ' Against a drawn blade, with the player's bar almost full.
+        b.EWkind = 5 : SetField(b, "Battou", True) : SetField(b, "EBtn", "")
+        b.ekokyu.Text = 90 : b.ready.Width = 2
+        Assert.NotEqual("", AI())
+    End Sub
 End Class
 
 Module BattleUi
+    ''' <summary>Puts a weapon of the kind in slot 0 and fights at the place.</summary>
+    Function Fight(place As Label, Optional kind As String = "長剣") As battle
+        EParaSet(EData)
+        Buki(0) = New Weapon With {.Name = "試し剣", .WType = kind, .AttackP = 200, .Jyuryo = 2, .Taikyu = 9}
+        Return StartFight(place)
+    End Function
+
     ''' <summary>Picks the place's opponent, takes weapon slot 0 on ready and starts the fight.</summary>
     Function StartFight(place As Label) As battle
         place.FindForm().Show()

@@ -2,7 +2,8 @@ Public Class MenuTests
     <Fact>
     Sub SaveThenLoadOrContinueRestoresTheGame()
         NewGame()
-        IO.File.Delete("/shikohuri/dat.txt")
+        Dim dat = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "shikohuri", "dat.txt")
+        IO.File.Delete(dat)
         Assert.Equal("セーブデータなし", Answer(Sub() Click(Fm.title.Loadgame)))
         Fm.main1.sikin.Text = "1234"
         Kin = 321
@@ -11,7 +12,7 @@ Public Class MenuTests
         Fm.kouko1.kou0.Text = "鉄鉱石"
         YokouLV = 3
         Assert.Equal("セーブ", Answer(Sub() Click(Fm.main1.save)))
-        Assert.Equal(276, IO.File.ReadAllLines("/shikohuri/dat.txt").Length)
+        Assert.Equal(276, IO.File.ReadAllLines(dat).Length)
         Fm.main1.sikin.Text = "0" : Kin = 1 : Buki(0).Name = "" : YokouLV = 1
         Assert.Equal("ロード", Answer(Sub() Click(Fm.main1.rodo)))
         Assert.Equal("1234", Fm.main1.sikin.Text)
@@ -35,7 +36,6 @@ Public Class MenuTests
         Click(Fm.main1.saikutu)
         Click(Fm.saikutu1.tetu1)
         Assert.True(Fm.result.Visible)
-        Hover(Fm.result)
         Assert.StartsWith("鉄", Fm.result.get1.Text)
         Assert.True(Fm.kouko1.kou0.Text = "鉄鉱石" Or Fm.sozaiko1.so0.Text = "鉄くず")
         Click(Fm.result.ok)
@@ -57,21 +57,31 @@ Public Class MenuTests
         Assert.Equal("鉄くず", Fm.sozaiko1.so0.Text)
         Assert.Equal("10", Fm.sozaiko1.ko0.Text)
         Assert.Equal("3900", Fm.main1.sikin.Text)
+        ' Only 4 of a lot fit on 95, and only they are paid for.
+        Fm.sozaiko1.ko0.Text = "95"
+        Assert.Equal("素材倉庫容量限界", Answer(Sub() Click(Fm.orosi.Sbuy)))
+        Assert.Equal("99", Fm.sozaiko1.ko0.Text)
+        Assert.Equal("3860", Fm.main1.sikin.Text)
     End Sub
 
     <Fact>
     Sub ExpandingTheFurnaceCostsMoneyAndUnlocksTemperatures()
         NewGame()
-        Fm.main1.sikin.Text = "15000"
+        Fm.main1.sikin.Text = "65000"
         Fm.main1.Show()
         Click(Fm.main1.sisetu)
-        Hover(Fm.kakutyo.youkaku)
-        Click(Fm.kakutyo.youkaku)
-        Assert.Equal(2, YokouLV)
+        For i = 1 To 3
+            Hover(Fm.kakutyo.youkaku)
+            Click(Fm.kakutyo.youkaku)
+        Next
+        Assert.Equal(4, YokouLV)
         Assert.Equal("5000", Fm.main1.sikin.Text)
-        Assert.True(Fm.kaji1.do25.Enabled)
+        Assert.True(Fm.kaji1.do50.Enabled)
         Hover(Fm.kakutyo.youkaku)
         Assert.Equal("資金不足", Answer(Sub() Click(Fm.kakutyo.youkaku)))
+        ' The エーテル溶鉱炉 costs the 500 a week that the screen shows, plus 90 for the stores.
+        Click(Fm.kakutyo.cancel)
+        Assert.Equal("590", Fm.main1.ijihi.Text)
     End Sub
 
     <Fact>
@@ -81,6 +91,16 @@ Public Class MenuTests
         Click(Fm.main1.soko)
         Click(Fm.soko1.kouko)
         Fm.kouko1.kou0.Text = "鉄鉱石"
+        ' Text dropped from another program discards nothing and selects nothing.
+        Hover(Fm.kouko1.kcancel)
+        Drop(Fm.kouko1.poi, "外の文字")
+        Drop(Fm.kouko1.kou0, "外の文字")
+        Assert.Equal("鍛冶場に戻る", Fm.kouko1.kcancel.Text)
+        Assert.Equal("", Fm.kaji1.mainstone.Text)
+        Hover(Fm.sozaiko1.scancel)
+        Drop(Fm.sozaiko1.poi, "外の文字")
+        Drop(Fm.sozaiko1.so0, "外の文字")
+        Assert.Equal("倉庫メニューに戻る", Fm.sozaiko1.scancel.Text)
         Drag(Fm.kouko1.kou0, Fm.kouko1.poi)
         Assert.Equal("", Fm.kouko1.kou0.Text)
         Fm.sozaiko1.so0.Text = "軽石" : Fm.sozaiko1.ko0.Text = "10"
@@ -90,6 +110,8 @@ Public Class MenuTests
         Mise(1) = "霞" : Nedan(1) = 50
         Click(Fm.main1.uridana)
         Assert.Equal("霞", Fm.misedana.Mbuki1.Text)
+        Drop(Fm.misedana.poi, "外の文字")
+        Assert.Equal("霞", Mise(1))
         Hold(Fm.misedana, "Btn", Fm.misedana.Mbuki1)
         Drag(Fm.misedana.Mbuki1, Fm.misedana.poi)
         Assert.Equal("", Mise(1))

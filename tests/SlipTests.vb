@@ -25,14 +25,19 @@ Public Class SlipTests
         Answer(Sub() Click(Fm.orosi.Sbuy))
         Assert.Equal("20", Fm.sozaiko1.ko3.Text)
 
-        ' Mining gives scrap three times in ten; the scrap tops up so3 the same way.
-        Fm.sozaiko1.so0.Text = "" : Fm.sozaiko1.so3.Text = "鉄くず" : Fm.sozaiko1.ko3.Text = 10
-        For t = 1 To 100
-            Fm.kouko1.kou0.Text = ""
+        ' Mining gives scrap three times in ten, 1 to 10 of it; the scrap tops up so3 the same
+        ' way, and a stack of 90 takes what was found, so it seldom reaches 99.
+        Fm.sozaiko1.so0.Text = "" : Fm.sozaiko1.so3.Text = "鉄くず"
+        Dim stacks As New List(Of Double)
+        For t = 1 To 300
+            Fm.kouko1.kou0.Text = "" : Fm.sozaiko1.ko3.Text = 90
+            Threading.Thread.Sleep(20)
             Answer(Sub() Click(Fm.saikutu1.tetu1))
-            If Fm.result.get1.Text.StartsWith("鉄くず") Then Exit For
+            If Fm.result.get1.Text.StartsWith("鉄くず") Then stacks.Add(Val(Fm.sozaiko1.ko3.Text))
+            If stacks.Count = 5 Then Exit For
         Next
-        Assert.InRange(Val(Fm.sozaiko1.ko3.Text), 11, 20)
+        Assert.All(stacks, Sub(k) Assert.InRange(k, 91, 99))
+        Assert.Contains(stacks, Function(k) k < 99)
     End Sub
 
     <Fact>

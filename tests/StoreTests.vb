@@ -47,6 +47,9 @@ Public Class StoreTests
         Buki(0).Name = "朧月" : Buki(0).WType = "短刀" : Buki(0).AttackP = 180 : Buki(0).Taikyu = 5 : Buki(0).WNO = 0 : Buki(0).Hyouka = 50
         Fm.bukiko1.buki0.Text = "朧月" : Fm.bukiko1.bukisyu0.Text = "短刀"
         Mise(0) = "霞" : Mise(1) = "0"
+        Hover(Fm.bukiko1.poi)
+        Drop(Fm.bukiko1.poi, "外の文字")
+        Assert.Equal("朧月", Buki(0).Name)
         Assert.Equal("売棚容量不足", Answer(Sub() Drag(Fm.bukiko1.buki0, Fm.bukiko1.narabe)))
         Assert.Equal("朧月", Buki(0).Name)
 
@@ -57,5 +60,9 @@ Public Class StoreTests
         Assert.Equal(0, Buki(0).Hyouka)
         Hover(Fm.ready.Wselect)
         Assert.Equal("なし", Fm.ready.Wselect.Items(0))
+        ' A cleared selection, as when a fight starts, leaves the weapon figures blank.
+        Fm.ready.Wselect.SelectedIndex = 0
+        Fm.ready.Wselect.SelectedIndex = -1
+        Assert.Equal("", Fm.ready.Rbukisyu.Text)
     End Sub
 End Class

@@ -26,7 +26,12 @@ Module Ui
     ''' <summary>Hovers the source (which picks it, as the forms' Btn does) and drops it on the target.</summary>
     Sub Drag(source As Control, target As Control)
         Hover(source)
-        Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(source.Text), 0, 1, 1, DragDropEffects.Move, DragDropEffects.Move))
+        Drop(target, source.Text)
+    End Sub
+
+    ''' <summary>Drops text on a control, as a drag from another program does.</summary>
+    Sub Drop(target As Control, text As String)
+        Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(text), 0, 1, 1, DragDropEffects.Move, DragDropEffects.Move))
     End Sub
 
     ''' <summary>
