@@ -209,21 +209,21 @@ Partial Public Class main1
             Case "セーブ"
                 ' The save and load branches each build this same path. The two must stay
                 ' identical, or a load will not find what a save wrote.
-                Dim F1ptah As String
-                F1ptah = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+                Dim F1path As String
+                F1path = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
                 ' CreateDirectory does nothing when the folder already exists. Because it runs
                 ' before the prompt, the folder is created even when the user cancels.
-                Directory.CreateDirectory(F1ptah & "\shikohuri")
+                Directory.CreateDirectory(F1path & "\shikohuri")
                 ' Choosing Cancel writes nothing and leaves any existing dat.txt untouched.
-                If MsgBox(F1ptah & "\shikohuri\dat.txtにデータを保存します。" & "データが既に存在する場合は" & "上書きされますがよろしいですか？（存在しない場合は作製されます）", vbOKCancel, "セーブ") = vbOK Then
+                If MsgBox(F1path & "\shikohuri\dat.txtにデータを保存します。" & "データが既に存在する場合は" & "上書きされますがよろしいですか？（存在しない場合は作製されます）", vbOKCancel, "セーブ") = vbOK Then
                     ' File.OpenWrite does not truncate an existing file. Without this delete, a
                     ' save shorter than the previous one would leave the old file's trailing bytes
                     ' after the new data, and the load would read them as extra lines.
-                    If System.IO.File.Exists(F1ptah & "\shikohuri\dat.txt") Then
-                        System.IO.File.Delete(F1ptah & "\shikohuri\dat.txt")
+                    If System.IO.File.Exists(F1path & "\shikohuri\dat.txt") Then
+                        System.IO.File.Delete(F1path & "\shikohuri\dat.txt")
                     End If
                     Dim fs As System.IO.FileStream = _
-                            System.IO.File.OpenWrite(F1ptah & "\shikohuri\dat.txt")
+                            System.IO.File.OpenWrite(F1path & "\shikohuri\dat.txt")
                     ' Encoding.Default is the machine's ANSI code page on .NET Framework. The load
                     ' branch reads with the same encoding, which the Japanese text needs in order
                     ' to come back unchanged.
@@ -405,21 +405,21 @@ Partial Public Class main1
                     fs.Close()
                 End If
             Case "ロード"
-                Dim F1ptah As String
-                F1ptah = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+                Dim F1path As String
+                F1path = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
                 ' The folder is created here as well, so it exists after a load attempt even when
                 ' no save file is found.
-                Directory.CreateDirectory(F1ptah & "\shikohuri")
+                Directory.CreateDirectory(F1path & "\shikohuri")
                 ' The confirmation is only asked when a save file exists. Otherwise the player
                 ' gets the message at the end and no game state is changed.
-                If System.IO.File.Exists(F1ptah & "\shikohuri\dat.txt") Then
+                If System.IO.File.Exists(F1path & "\shikohuri\dat.txt") Then
                     ' Choosing Cancel leaves every field as it was. The reader is not opened until
                     ' the player agrees.
-                    If MsgBox(F1ptah & "\shikohuri\dat.txtからデータを読み込みます。" & "現在の保存されていないデータは破棄されますがよろしいですか？", vbOKCancel, "ロード") = vbOK Then
+                    If MsgBox(F1path & "\shikohuri\dat.txtからデータを読み込みます。" & "現在の保存されていないデータは破棄されますがよろしいですか？", vbOKCancel, "ロード") = vbOK Then
                         ' This must use the same encoding as the StreamWriter in the save branch,
                         ' or the name and the other text fields would be decoded with the wrong
                         ' code page.
-                        Dim objReader As New System.IO.StreamReader(F1ptah & "\shikohuri\dat.txt", System.Text.Encoding.Default)
+                        Dim objReader As New System.IO.StreamReader(F1path & "\shikohuri\dat.txt", System.Text.Encoding.Default)
 
                         ' Lines are read in exactly the order the save branch writes them. Each
                         ' value is assigned as soon as it is read, so an exception part-way

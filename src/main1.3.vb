@@ -53,13 +53,13 @@ Partial Public Class main1
         gijyutu.Text = Gi
         tairyoku.Text = Tai
         syunbin.Text = Syun
-        Dim y As Integer
+        Dim yijihi As Integer
         ' Each level sets every listed kaji1 control, so the result never depends on the previous
         ' level; options unlock cumulatively. Any value outside 1 to 7 leaves the kaji1 controls
-        ' as they were and y at 0.
+        ' as they were and yijihi at 0.
         Select Case YokouLV
             Case 1
-                y = 100
+                yijihi = 100
                 kaji1.do20.Enabled = False
                 kaji1.do25.Enabled = False
                 kaji1.do30.Enabled = False
@@ -79,7 +79,7 @@ Partial Public Class main1
                 kaji1.Maskdo.Visible = False
                 kaji1.maskdo2.Visible = False
             Case 2
-                y = 200
+                yijihi = 200
                 kaji1.do20.Enabled = True
                 kaji1.do25.Enabled = True
                 kaji1.do30.Enabled = False
@@ -99,7 +99,7 @@ Partial Public Class main1
                 kaji1.Maskdo.Visible = False
                 kaji1.maskdo2.Visible = False
             Case 3
-                y = 300
+                yijihi = 300
                 kaji1.do20.Enabled = True
                 kaji1.do25.Enabled = True
                 kaji1.do30.Enabled = True
@@ -119,7 +119,7 @@ Partial Public Class main1
                 kaji1.Maskdo.Visible = False
                 kaji1.maskdo2.Visible = False
             Case 4
-                y = 500
+                yijihi = 500
                 kaji1.do20.Enabled = True
                 kaji1.do25.Enabled = True
                 kaji1.do30.Enabled = True
@@ -139,7 +139,7 @@ Partial Public Class main1
                 kaji1.Maskdo.Visible = False
                 kaji1.maskdo2.Visible = False
             Case 5
-                y = 1000
+                yijihi = 1000
                 kaji1.do20.Enabled = True
                 kaji1.do25.Enabled = True
                 kaji1.do30.Enabled = True
@@ -159,7 +159,7 @@ Partial Public Class main1
                 kaji1.Maskdo.Visible = False
                 kaji1.maskdo2.Visible = False
             Case 6
-                y = 3000
+                yijihi = 3000
                 kaji1.do20.Enabled = True
                 kaji1.do25.Enabled = True
                 kaji1.do30.Enabled = True
@@ -179,7 +179,7 @@ Partial Public Class main1
                 kaji1.Maskdo.Visible = False
                 kaji1.maskdo2.Visible = False
             Case 7
-                y = 5000
+                yijihi = 5000
                 kaji1.do20.Enabled = True
                 kaji1.do25.Enabled = True
                 kaji1.do30.Enabled = True
@@ -202,7 +202,7 @@ Partial Public Class main1
         End Select
         ' Weekly upkeep is a level-based base cost plus 10 for each unit of the four counts. For
         ' example, level 3 with BukiY=2, KouY=1, SozaiY=0 and UriY=4 gives 300+20+10+0+40 = 370.
-        ijihi.Text = y + BukiY * 10 + KouY * 10 + SozaiY * 10 + UriY * 10
+        ijihi.Text = yijihi + BukiY * 10 + KouY * 10 + SozaiY * 10 + UriY * 10
     End Sub
 
 End Class

@@ -30,7 +30,7 @@ Public Class orosi
                 If Val(Ssikin.Text) < Val(Sne.Text) Then
                     MsgBox("資金が足りないので鉱石を購入できません。", MsgBoxStyle.OkOnly, "資金不足")
                 Else
-                    Dim sozai As String = ""
+                    Dim sozaiko As String = ""
                     ' A material purchase is one lot of 10, and it is charged the lot price shown
                     ' in Sne, or its share for the units that fit.
                     Dim Ksu As Integer = 10
@@ -38,22 +38,22 @@ Public Class orosi
                     ' SList.Text is the selected item's text. It is compared with the text of the
                     ' storage labels, so the list entries and the stored names must be written
                     ' identically.
-                    Dim Sbtn As String = SList.Text
+                    Dim Sozaimei As String = SList.Text
                     Dim ctrl As Control
                     ' Every Label on sozaiko1 whose text equals the chosen item name is checked,
                     ' and the last match wins. Its Name picks the slot in the Select below. Only
                     ' the names so0 to so15 are handled there. Any other matching label name
                     ' leaves the purchase undone, with no charge and no message.
                     For Each ctrl In sozaiko1.Controls
-                        If TypeOf ctrl Is Label AndAlso ctrl.Text = Sbtn Then
-                            sozai = ctrl.Name
+                        If TypeOf ctrl Is Label AndAlso ctrl.Text = Sozaimei Then
+                            sozaiko = ctrl.Name
                         End If
                     Next
 
                     ' An item already in storage is added to its existing slot. An item not yet
                     ' stored takes the first free slot in the branch after Else.
-                    If sozai <> "" Then
-                        Select Case sozai
+                    If sozaiko <> "" Then
+                        Select Case sozaiko
                             Case "so0"
                                 ' The first slot tests the sum itself, so it accepts any count up
                                 ' to 89: 89 + 10 = 99 is stored as is, and 90 goes to the clamp
@@ -299,97 +299,97 @@ Public Class orosi
                         ' SozaiY sets how many kinds of material can be held. A new slot starts at
                         ' Ksu, one lot of 10.
                         If sozaiko1.so0.Text = "" Then
-                            sozaiko1.so0.Text = Sbtn
+                            sozaiko1.so0.Text = Sozaimei
                             sozaiko1.ko0.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so1.Text = "" Then
-                            sozaiko1.so1.Text = Sbtn
+                            sozaiko1.so1.Text = Sozaimei
                             sozaiko1.ko1.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so2.Text = "" AndAlso 2 < SozaiY Then
-                            sozaiko1.so2.Text = Sbtn
+                            sozaiko1.so2.Text = Sozaimei
                             sozaiko1.ko2.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so3.Text = "" AndAlso 3 < SozaiY Then
-                            sozaiko1.so3.Text = Sbtn
+                            sozaiko1.so3.Text = Sozaimei
                             sozaiko1.ko3.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so4.Text = "" AndAlso 4 < SozaiY Then
-                            sozaiko1.so4.Text = Sbtn
+                            sozaiko1.so4.Text = Sozaimei
                             sozaiko1.ko4.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so5.Text = "" AndAlso 5 < SozaiY Then
-                            sozaiko1.so5.Text = Sbtn
+                            sozaiko1.so5.Text = Sozaimei
                             sozaiko1.ko5.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so6.Text = "" AndAlso 6 < SozaiY Then
-                            sozaiko1.so6.Text = Sbtn
+                            sozaiko1.so6.Text = Sozaimei
                             sozaiko1.ko6.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so7.Text = "" AndAlso 7 < SozaiY Then
-                            sozaiko1.so7.Text = Sbtn
+                            sozaiko1.so7.Text = Sozaimei
                             sozaiko1.ko7.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so8.Text = "" AndAlso 8 < SozaiY Then
-                            sozaiko1.so8.Text = Sbtn
+                            sozaiko1.so8.Text = Sozaimei
                             sozaiko1.ko8.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so9.Text = "" AndAlso 9 < SozaiY Then
-                            sozaiko1.so9.Text = Sbtn
+                            sozaiko1.so9.Text = Sozaimei
                             sozaiko1.ko9.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so10.Text = "" AndAlso 10 < SozaiY Then
-                            sozaiko1.so10.Text = Sbtn
+                            sozaiko1.so10.Text = Sozaimei
                             sozaiko1.ko10.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so11.Text = "" AndAlso 11 < SozaiY Then
-                            sozaiko1.so11.Text = Sbtn
+                            sozaiko1.so11.Text = Sozaimei
                             sozaiko1.ko11.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so12.Text = "" AndAlso 12 < SozaiY Then
-                            sozaiko1.so12.Text = Sbtn
+                            sozaiko1.so12.Text = Sozaimei
                             sozaiko1.ko12.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so13.Text = "" AndAlso 13 < SozaiY Then
-                            sozaiko1.so13.Text = Sbtn
+                            sozaiko1.so13.Text = Sozaimei
                             sozaiko1.ko13.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so14.Text = "" AndAlso 14 < SozaiY Then
-                            sozaiko1.so14.Text = Sbtn
+                            sozaiko1.so14.Text = Sozaimei
                             sozaiko1.ko14.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)
                             MsgBox("購入しました。", MsgBoxStyle.OkOnly, "購入確認")
                         ElseIf sozaiko1.so15.Text = "" AndAlso 15 < SozaiY Then
-                            sozaiko1.so15.Text = Sbtn
+                            sozaiko1.so15.Text = Sozaimei
                             sozaiko1.ko15.Text = Ksu
                             Ssikin.Text = Val(Ssikin.Text) - Val(Sne.Text)
                             main1.sikin.Text = Val(main1.sikin.Text) - Val(Sne.Text)

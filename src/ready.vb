@@ -277,22 +277,21 @@ Public Class ready
 
     Private Sub Wselect_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Wselect.SelectedIndexChanged
 
-        ' This local F hides the form-level flag and does not change it.
-        Dim F As Boolean = False
+        Dim itti As Boolean = False
 
         ' With no selection the index is -1, so the loop does not run.
         For I As Integer = 0 To Wselect.SelectedIndex
             If Wselect.Text = Wselect.Items(I) Then
-                F = True
+                itti = True
                 Exit For
             End If
         Next I
 
-        If F = False Then
+        If itti = False Then
             Wselect.Text = ""
         End If
 
-        If Wselect.SelectedIndex <= 0 AndAlso F = False Then
+        If Wselect.SelectedIndex <= 0 AndAlso itti = False Then
             Rbukisyu.Text = ""
             RWAP.Text = 0
             Rtaikyu.Text = 0

@@ -80,21 +80,21 @@ Public Class result
                         godF = True
                     End If
             End Select
-            Dim number As Byte = 0
+            Dim ransu As Byte = 0
             Dim i As Byte
             Randomize()
             For i = 0 To UriY - 1
-                ' number is 1 to 100. A filled slot sells when fame exceeds it, so fame 30 sells
+                ' ransu is 1 to 100. A filled slot sells when fame exceeds it, so fame 30 sells
                 ' on 1 to 29, about 29%.
-                number = Int(Rnd(10) * 100) + 1
+                ransu = Int(Rnd(10) * 100) + 1
                 If Action = 18 Then
                     ' Action 18 lowers numbers above 10 by 10, making sales more likely.
-                    If number - 10 > 0 Then
-                        number -= 10
+                    If ransu - 10 > 0 Then
+                        ransu -= 10
                     End If
                 End If
                 If Mise(i) <> "" Then
-                    If Val(Rtimeido.Text) > number Then
+                    If Val(Rtimeido.Text) > ransu Then
                         ' Shelf labels exist for slots 0 to 15 only.
                         Select Case i
                             Case 0

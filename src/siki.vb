@@ -366,7 +366,7 @@ Public Class siki
     ''' label and the main funds label.
     ''' </summary>
     Private Sub Sbuy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Sbuy.Click
-        Dim sentakuF As Boolean = False
+        Dim manpaiF As Boolean = False
         Dim i, bangou As Byte
         ' A price equal to the funds is allowed and leaves 0. With no selection, this test fails
         ' whatever the funds, so the selection message is shown before the funds message.
@@ -378,10 +378,10 @@ Public Class siki
                     bangou = i
                     Exit For
                 ElseIf i = BukiY - 1 Then
-                    sentakuF = True
+                    manpaiF = True
                 End If
             Next
-            If Not sentakuF Then
+            If Not manpaiF Then
                 ' The funds are held in two labels, this one and main1.sikin. Both get the same
                 ' deduction so they stay equal, for example 500 - 300 leaves 200 in each.
                 Ssikin.Text = Val(Ssikin.Text) - Val(kakaku.Text)

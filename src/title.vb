@@ -69,18 +69,18 @@ Public Class title
         ' The save is looked up under the user's application data folder reported by the runtime,
         ' with "\shikohuri\dat.txt" appended. The code that writes the save has to resolve the
         ' same path.
-        Dim pfn As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+        Dim F1path As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 
         ' A missing file is the only case checked up front. If a numeric line holds text that CLng
         ' cannot convert, CLng throws InvalidCastException. Fields assigned before that point keep
         ' the values already read.
-        If System.IO.File.Exists(pfn & "\shikohuri\dat.txt") Then
+        If System.IO.File.Exists(F1path & "\shikohuri\dat.txt") Then
 
             Dim SR As System.IO.StreamReader
             ' Encoding.Default is the system ANSI code page. The Japanese text lines (names,
             ' weapon types, control texts) read back correctly only when the file was written with
             ' the same code page.
-            SR = New System.IO.StreamReader(pfn & "\shikohuri\dat.txt", System.Text.Encoding.Default)
+            SR = New System.IO.StreamReader(F1path & "\shikohuri\dat.txt", System.Text.Encoding.Default)
 
             ' Starts at 0. The loop below uses it as the index 0 to 15 into Buki, Mise and Nedan,
             ' so those arrays must have at least 16 elements.

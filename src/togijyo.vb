@@ -9,15 +9,15 @@ Public Class togijyo
         Btn = DirectCast(sender, Label)
         Dim n As Integer
         Dim bukij As Boolean = False
-        Dim bukiy As Boolean = False
+        Dim aki As Boolean = False
         ' A slot counts as holding a weapon unless its Name is "" or "0". bukij becomes True if
-        ' any slot holds one, and bukiy if any slot is free. Both can be True at once. If BukiY is
+        ' any slot holds one, and aki if any slot is free. Both can be True at once. If BukiY is
         ' 0, both stay False, so every class and the smithy are refused.
-        For n = 0 To Module1.BukiY - 1
+        For n = 0 To BukiY - 1
             If Buki(n).Name <> "" And Buki(n).Name <> "0" Then
                 bukij = True
             ElseIf Buki(n).Name = "" Or Buki(n).Name = "0" Then
-                bukiy = True
+                aki = True
             End If
         Next
         Dim ennum As Integer
@@ -202,7 +202,7 @@ Public Class togijyo
                 End If
             Case "鍛冶工房　四季折々"
                 ' The smithy needs at least one free armoury slot, not an owned weapon.
-                If bukiy = True Then
+                If aki = True Then
                     ' The player's money is passed to the smithy as text.
                     siki.Ssikin.Text = main1.sikin.Text
                     siki.Show()
