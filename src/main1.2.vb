@@ -262,7 +262,7 @@ Partial Public Class main1
                         ' Each text value must stay on a single line. A line break inside one
                         ' would shift every later field when the file is read back.
                         sw.WriteLine(Buki(j).Name)
-                        sw.WriteLine(CInt(Buki(j).Taikyu) Xor &H1C2A)
+                        sw.WriteLine(Buki(j).Taikyu Xor &H1C2A)
                         sw.WriteLine(CLng(Buki(j).WNO) Xor &H1C2AL)
                         sw.WriteLine(Buki(j).WType)
                         ' The shelf contents are saved twice: here as Mise and Nedan, and again

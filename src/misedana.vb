@@ -279,12 +279,10 @@ Public Class misedana
     Private Sub poi_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop
         'オブジェクト内にドロップされた時の処理
         If Btn IsNot Nothing AndAlso Btn.Text <> "" Then
-            Dim s As String
-            s = Btn.Name
             ' Matches the control's Name string, so each case must equal the Name the designer
             ' assigns. A renamed label would fall through every case and nothing would be
             ' discarded.
-            Select Case s
+            Select Case Btn.Name
                 Case "Mbuki0"
                     ' Clearing both arrays together keeps each name and price pair in step. The
                     ' form's MouseMove then treats the slot as empty and shows blank labels for

@@ -26,8 +26,7 @@ Public Class saikutu1
         Next
         ' The cases key on the control Name, so renaming a label in the designer drops its site
         ' from this Select without any error.
-        Dim buy As String = Btn.Name
-        Select Case buy
+        Select Case Btn.Name
             Case "tetu1" '鉄鋼採掘場１
                 Action = 0
                 Randomize()
@@ -548,10 +547,9 @@ Public Class saikutu1
     Private Sub adaman_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tetu1.MouseMove, tetu2.MouseMove, koutetu.MouseMove, misuriru.MouseMove, oriharu.MouseMove, adaman.MouseMove, kurisutaru.MouseMove, kokuyou.MouseMove, kobit.MouseMove, cancel.MouseMove
         Btn = sender
         Btn.BackColor = Color.Gray
-        Dim ben As String = Btn.Text
         ' This matches on the label's Text, while the click handler matches on its Name. Renaming
         ' a label's text in the designer silently blanks its description here.
-        Select Case ben
+        Select Case Btn.Text
             Case "鉄鋼採掘場１"
                 help.Text = "採掘の盛んな鉄鋼採掘場です。質のよい鉱石は望めませんが、安全に採掘することができます。"
             Case "鉄鋼採掘場２"

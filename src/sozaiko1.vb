@@ -4,10 +4,9 @@ Public Class sozaiko1
 
     Private Sub kcancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kcancel.Click, scancel.Click
         Btn = DirectCast(sender, Label)
-        Dim N As String = Btn.Text
         ' Routing depends on the label text. Changing the caption in the designer stops this
         ' handler from acting.
-        Select Case N
+        Select Case Btn.Text
             Case "倉庫メニューに戻る"         '戻るの初期処理
                 soko1.Show()
                 ' The target form takes this window's position, so switching screens does not make
@@ -92,8 +91,7 @@ Public Class sozaiko1
         '判別した結果のコントロールをDirectCast指定
         Btn = DirectCast(sender, Label)
         ' Each material label soN is paired with the count label koN in the same row.
-        Dim S As String = Btn.Name     '移動先指定の文字列合わせ
-        Select Case S
+        Select Case Btn.Name     '移動先指定の文字列合わせ
             Case "so0"
                 Btn2 = ko0
             Case "so1"
@@ -146,10 +144,9 @@ Public Class sozaiko1
     Private Sub so0_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles so0.MouseMove, so1.MouseMove, so2.MouseMove, so3.MouseMove, so4.MouseMove, so5.MouseMove, so6.MouseMove, so7.MouseMove, so8.MouseMove, so9.MouseMove, so10.MouseMove, so11.MouseMove, so12.MouseMove, so13.MouseMove, so14.MouseMove, so15.MouseMove, kcancel.MouseMove, scancel.MouseMove, poi.MouseMove
         Btn = DirectCast(sender, Label)
         Btn.BackColor = Color.Gray     'メニューMouseMove再生
-        Dim J As String = Btn.Text
         ' The help text is chosen by the displayed name. Names not listed here leave the previous
         ' help text in place.
-        Select Case J
+        Select Case Btn.Text
             Case "倉庫メニューに戻る"
                 help.Text = "倉庫メニューに戻ります。"
             Case "鍛冶場に戻る"
