@@ -1,4 +1,4 @@
-Public Class SlipTests
+Public Class StockAndMineTests
     <Fact>
     Sub AuroraStoneWeighsThirtyInTheForge()
         NewGame()
