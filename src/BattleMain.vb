@@ -6,24 +6,24 @@ Partial Public Class battle
             If KBoost = False Then
                 If RBoost = False Then
                     If Syohi > 0 Then
-                        If Syohi <> I Then
-                            I = I + 1
+                        If Syohi <> SyohiZumi Then
+                            SyohiZumi = SyohiZumi + 1
                             kokyu.Text = Val(kokyu.Text) - 1
                             kokyu.Width = kokyu.Width - 2
                         Else
-                            I = Syohi
+                            SyohiZumi = Syohi
                         End If
                     Else
-                        I = Syohi
+                        SyohiZumi = Syohi
                     End If
                 Else
-                    I = Syohi
+                    SyohiZumi = Syohi
                 End If
             Else
-                I = Syohi
+                SyohiZumi = Syohi
             End If
         Else
-            I = Syohi
+            SyohiZumi = Syohi
         End If
 
         If Damage > 0 Then
@@ -58,24 +58,24 @@ Partial Public Class battle
             If EKBoost = False Then
                 If ERBoost = False Then
                     If ESyohi > 0 Then
-                        If ESyohi <> M Then
-                            M = M + 1
+                        If ESyohi <> ESyohiZumi Then
+                            ESyohiZumi = ESyohiZumi + 1
                             ekokyu.Text = Val(ekokyu.Text) - 1
                             ekokyu.Width = ekokyu.Width - 2
                         Else
-                            M = ESyohi
+                            ESyohiZumi = ESyohi
                         End If
                     Else
-                        M = ESyohi
+                        ESyohiZumi = ESyohi
                     End If
                 Else
-                    M = ESyohi
+                    ESyohiZumi = ESyohi
                 End If
             Else
-                M = ESyohi
+                ESyohiZumi = ESyohi
             End If
         Else
-            M = ESyohi
+            ESyohiZumi = ESyohi
         End If
 
         If EDamage > 0 Then
@@ -112,7 +112,7 @@ Partial Public Class battle
         End If
         kokyu.Text = "100"
         kokyu.Width = 200
-        I = Syohi
+        SyohiZumi = Syohi
 S:
 
         If ECBoost = False Then
@@ -124,16 +124,16 @@ S:
         End If
         ekokyu.Text = "100"
         ekokyu.Width = 200
-        M = ESyohi
+        ESyohiZumi = ESyohi
 S1:
 
         ' Settles the exchange only once both fighters' stamina and HP drains have finished.
         ' Because the counters are then reset to zero, this condition stays true, so the block
         ' runs again on every later tick while nothing is draining. The `ready.Width = 0` and Cyan
         ' checks below are what stop a stagger from being applied twice.
-        If I = Syohi Then
+        If SyohiZumi = Syohi Then
             If Damage = 0 Then
-                If M = ESyohi Then
+                If ESyohiZumi = ESyohi Then
                     If EDamage = 0 Then
                         If kokyu.Text < 0 Then
                             kokyu.Text = 0
@@ -156,8 +156,8 @@ S1:
                         Damage = 0
                         ESyohi = 0
                         EDamage = 0
-                        I = 0
-                        M = 0
+                        SyohiZumi = 0
+                        ESyohiZumi = 0
 
                         ' Only one of Swing, SwayMiss and Slip applies per tick, in that order of
                         ' priority. Unlike the other two, the Swing branch leaves Back and HumiB
@@ -301,7 +301,7 @@ S1:
                                             ' Int floors, so 55 becomes 27. kokyu2 was synced
                                             ' earlier this tick, so it is set again here to match
                                             ' the halved bar.
-                                            kokyu.Text = Int(Val(kokyu.Text / 2))
+                                            kokyu.Text = Int(kokyu.Text / 2)
                                             kokyu.Width = Int(kokyu.Width / 2)
                                             kokyu2.Width = kokyu.Width
                                         End If
@@ -481,7 +481,7 @@ S1:
                                         If ERBoost = False Then
                                             ' Halved by the same rule as the player: floored, and
                                             ' skipped while the enemy is boosted.
-                                            ekokyu.Text = Int(Val(ekokyu.Text / 2))
+                                            ekokyu.Text = Int(ekokyu.Text / 2)
                                             ekokyu.Width = Int(ekokyu.Width / 2)
                                             ekokyu2.Width = ekokyu.Width
                                         End If
@@ -647,9 +647,6 @@ S1:
                                 If kokyu.Text >= 90 Then
                                     toku2.Enabled = True
                                 End If
-                            End If
-                            If Wkind = 3 Then
-                                toku1.Enabled = True
                             End If
                             If Wkind = 4 Then
                                 toku1.Enabled = True
@@ -981,15 +978,16 @@ A1:
     End Sub
 
     ''' <summary>
-    ''' How long a released spirit (闘気開放) lasts. The release sets J for the player or N for the
-    ''' enemy, and that side gets one of the three boosts, which keep its breath at 100 (wait_Tick)
-    ''' and make its kind of hit critical (DCheck, EDCheck), until the count runs out. The count
-    ''' falls only while Timer runs, so the time is the fight's own, not the time spent choosing.
+    ''' How long a released spirit (闘気開放) lasts. The release sets ToukiNokori for the
+    ''' player or EToukiNokori for the enemy, and that side gets one of the three boosts, which keep
+    ''' its breath at 100 (wait_Tick) and make its kind of hit critical (DCheck, EDCheck), until the
+    ''' count runs out. The count falls only while Timer runs, so the time is the fight's own, not
+    ''' the time spent choosing.
     ''' </summary>
     Private Sub kaihoT_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles kaihoT.Tick
-        Touki(J, CBoost, KBoost, RBoost)
-        Touki(N, ECBoost, EKBoost, ERBoost)
-        If J = 0 And N = 0 Then kaihoT.Enabled = False
+        Touki(ToukiNokori, CBoost, KBoost, RBoost)
+        Touki(EToukiNokori, ECBoost, EKBoost, ERBoost)
+        If ToukiNokori = 0 And EToukiNokori = 0 Then kaihoT.Enabled = False
     End Sub
 
     Private Sub Touki(ByRef Nokori As Byte, ByRef CB As Boolean, ByRef KB As Boolean, ByRef RB As Boolean)

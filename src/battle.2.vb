@@ -37,7 +37,7 @@ Partial Public Class battle
         Dim WeightEffect As Double
         ' Adds 0.003 per hundredth of weight, giving 1 + 0.3 × WWeight. WWeight 2 gives 1.6. A
         ' weight of zero or less leaves it at 1.
-        For visible As Integer = 1 To WWeight * 100
+        For i As Integer = 1 To WWeight * 100
             WeightEffect += 0.003
         Next
         WeightEffect += 1

@@ -79,8 +79,8 @@ Partial Public Class battle
         ' the player's bar has run out.
         If ready.Width <= 0 And ECounter = False Then
             ready.Visible = False
-            ' The timer stops here. Only the defensive moves below restart it, and not if AIChenge
-            ' is set; in that case they clear AIChenge instead.
+            ' The timer stops here. Only the defensive moves below restart it, and not if AIChange
+            ' is set; in that case they clear AIChange instead.
             Timer.Enabled = False
             '反撃処理(技発動)
             If ready.BackColor = Color.Pink Then
@@ -109,20 +109,20 @@ Partial Public Class battle
                             If Btn.Text = "刀身防御" Then Gado = True
                             kokyu.Text = CStr(CDbl(kokyu.Text) + 1)
                             kokyu.Width = kokyu.Width + 2 * 1
-                            If AIChenge = False Then
+                            If AIChange = False Then
                                 Timer.Enabled = True
                             Else
-                                AIChenge = False
+                                AIChange = False
                             End If
                         End If
                     Else
                         If Swing = False And SwayMiss = False And Slip = False Then
                             If Btn.Text = "パリィ" Then Parii = True
                             If Btn.Text = "刀身防御" Then Gado = True
-                            If AIChenge = False Then
+                            If AIChange = False Then
                                 Timer.Enabled = True
                             Else
-                                AIChenge = False
+                                AIChange = False
                             End If
                         End If
                     End If
@@ -183,7 +183,7 @@ Partial Public Class battle
                             Counter = False
                         End If
                         ' Val reads the breath labels, so text that is not a number counts as 0.
-                        EDamage = CInt(DCheck(Wkind, CInt(Val(kokyu.Text)), CInt(Val(ekokyu.Text)), maai.Text))
+                        EDamage = DCheck(Wkind, CInt(Val(kokyu.Text)), CInt(Val(ekokyu.Text)), maai.Text)
                         ' If the opponent is in a Pink counter stance, the attack pushes the
                         ' distance back one step.
                         If eready.BackColor = Color.Pink Then
@@ -273,16 +273,16 @@ Partial Public Class battle
                         ' Val gives a Double, and CInt rounds halves to even. An hp of 75 gives 75
                         ' - 37.5 = 37.5, which becomes 38.
                         Damage = CInt(Val(hp.Text) - Val(hp.Text) / 2)
-                        kokyu.Text = CStr(100)
+                        kokyu.Text = "100"
                         kokyu.Width = 2 * 100
                         maai.ForeColor = Color.Lime
                         maai.Text = "遠"
                         ' Releasing spirit sets own breath to 100, resets the distance to 遠 and
                         ' sets the opponent's combo count to 0.
-                        erengeki.Text = CStr(0)
+                        erengeki.Text = "0"
                         kaihoT.Enabled = True
-                        ' kaihoT keeps a boost on the player while J counts down.
-                        J = 50
+                        ' kaihoT keeps a boost on the player while ToukiNokori counts down.
+                        ToukiNokori = 50
                         help.Text = namae.Text + "は自分の体力と引き換えに闘気を開放した！！" + vbCrLf + help.Text
                         '消費なし
                 End Select
@@ -337,7 +337,7 @@ Partial Public Class battle
                     Else
                         ECounter = False
                     End If
-                    Damage = CInt(EDCheck(EWkind, CInt(Val(kokyu.Text)), CInt(Val(ekokyu.Text)), maai.Text))
+                    Damage = EDCheck(EWkind, CInt(Val(kokyu.Text)), CInt(Val(ekokyu.Text)), maai.Text)
                     If ready.BackColor = Color.Pink Then
                         Select Case maai.Text
                             Case "中"
@@ -413,20 +413,20 @@ Partial Public Class battle
                     ' CInt rounds halves to even: an ehp of 75 gives 38 and an ehp of 77 also
                     ' gives 38.
                     EDamage = CInt(Val(ehp.Text) / 2)
-                    ekokyu.Text = CStr(100)
+                    ekokyu.Text = "100"
                     ekokyu.Width = 2 * 100
                     maai.ForeColor = Color.Lime
                     maai.Text = "遠"
-                    rengeki.Text = CStr(0)
+                    rengeki.Text = "0"
                     kaihoT.Enabled = True
-                    N = 50
+                    EToukiNokori = 50
                     help.Text = enamae.Text + "は自分の体力と引き換えに闘気を開放した！！" + vbCrLf + help.Text
                     Timer.Enabled = False
                     '消費なし
                 Case Else
             End Select
         End If
-        ' AIChenge only lasts one full tick. Any path that leaves through Exit Sub keeps it set.
-        AIChenge = False
+        ' AIChange only lasts one full tick. Any path that leaves through Exit Sub keeps it set.
+        AIChange = False
     End Sub
 End Class

@@ -12,12 +12,12 @@ Partial Public Class battle
     ''' </summary>
     Private Function AI()
         '敵の行動決定
-        Dim Exp As Double
-        Dim Exp2 As Integer
-        Dim Exp3 As Integer
-        Dim Exp4 As Double
+        Dim Iryoku As Double
+        Dim Soku As Integer
+        Dim SokuSyohi As Integer
+        Dim Hosei As Double
         Dim k As Integer
-        Dim k2 As Double
+        Dim WeightEffect As Double
         Dim k3 As Integer
         Dim k4 As Integer
         Dim k6 As Double
@@ -2156,57 +2156,59 @@ Partial Public Class battle
                 ' lists, so they keep the 0 width.
                 If eready.Width <> 0 Then eready.Width = 0
                 help.Text = enamae.Text & "はフェイクをキャンセル！" & vbCrLf & help.Text
-                AIChenge = True
+                AIChange = True
                 Timer.Enabled = False
             End If
 
             '溜め完了
-            Exp2 = 100
-            Exp3 = 0
-            ' Exp scales EKin by ekokyu as a percentage. For example, ekokyu 80 and EKin 250 give
+            Soku = 100
+            SokuSyohi = 0
+            ' Iryoku scales EKin by ekokyu as a percentage. For example, ekokyu 80 and EKin 250 give
             ' 200.
-            Exp = Val(ekokyu.Text) / 100 * EKin
-            ' Exp3 is 15 times the first k at which Exp drops below 10^(k+2), plus the integer
-            ' part of Exp / Exp2. Exp below 1000 always stops at k = 1. For example, Exp = 200
-            ' gives 15 + 2 = 17, Exp = 4500 gives 30 + 4 = 34, and Exp = 50 gives 15 + 0 = 15. Any
-            ' match makes Exp3 at least 15, so the non-zero test ends the loop at the first match.
+            Iryoku = Val(ekokyu.Text) / 100 * EKin
+            ' SokuSyohi is 15 times the first k at which Iryoku drops below 10^(k+2), plus the
+            ' integer part of Iryoku / Soku. Iryoku below 1000 always stops at k = 1. For example,
+            ' Iryoku = 200 gives 15 + 2 = 17, Iryoku = 4500 gives 30 + 4 = 34, and Iryoku = 50 gives
+            ' 15 + 0 = 15. Any match makes SokuSyohi at least 15, so the non-zero test ends the loop
+            ' at the first match.
             For k = 1 To 10
-                If Int(Exp / Exp2) < 10 Then
-                    Exp3 = k * 15 + Int(Exp / Exp2)
+                If Int(Iryoku / Soku) < 10 Then
+                    SokuSyohi = k * 15 + Int(Iryoku / Soku)
                 End If
-                ' Exp2 is an Integer and grows from 100 by a factor of ten each pass. The step
-                ' after 10^9 does not fit in an Integer, so the loop relies on Exp staying below
-                ' 10^10.
-                Exp2 = Exp2 * 10
-                If Exp3 <> 0 Then
+                ' Soku is an Integer and grows from 100 by a factor of ten each pass. The step
+                ' after 10^9 does not fit in an Integer, so the loop relies on Iryoku staying below
+                ' 10^9.
+                Soku = Soku * 10
+                If SokuSyohi <> 0 Then
                     Exit For
                 End If
             Next
-            ' k2 is a local Double that starts at 0 on every call. It collects 0.003 per pass,
-            ' which comes to about EWWeight * 0.3. The next line adds 1, so EWWeight = 2 gives 200
-            ' passes and k2 of about 1.6. The total is a floating-point sum, not an exact product.
+            ' WeightEffect is a local Double that starts at 0 on every call. It collects 0.003 per
+            ' pass, which comes to about EWWeight * 0.3. The next line adds 1, so EWWeight = 2 gives
+            ' 200 passes and WeightEffect of about 1.6. The total is a floating-point sum, not an
+            ' exact product.
             For k = 1 To EWWeight * 100
-                k2 = k2 + 0.003
+                WeightEffect = WeightEffect + 0.003
             Next
-            k2 = k2 + 1
+            WeightEffect = WeightEffect + 1
 
             '連撃困難補正：連撃が苦手だと溜めが短い
-            Exp4 = (100 - Val(erengeki.Text) * 10) / 100
-            If Exp4 < 0.5 Then
-                Exp4 = 0.5
+            Hosei = (100 - Val(erengeki.Text) * 10) / 100
+            If Hosei < 0.5 Then
+                Hosei = 0.5
             End If
             '子どもやフェイント攻撃は強くないので補正しない
             Select Case AI
                 Case "弱横斬", "弱縦斬", "弱刺突", "弱フェイク", "チャージ", "蹴り上げ", "抜刀（強横）", "抜刀（強縦）", "抜刀フェイク", "体落とし", "かち上げ", "前蹴り", "ブン投げる", "気合（特フェイク）"
-                    ' Weak actions use k2 as it stands.
-                    k6 = k2
+                    ' Weak actions use WeightEffect as it stands.
+                    k6 = WeightEffect
                     If EHumiB = True Then
                         ' This path halves the bar and uses a wider clamp of 10 to 30. With k6 =
-                        ' 1.6, ekokyu 80, Exp3 17 and Exp4 0.7: Int((24 + 4.8 - 17) * 0.7 / 2) + 1
-                        ' = Int(4.13) + 1 = 5, which the clamp raises to 10. Lower ekokyu adds
+                        ' 1.6, ekokyu 80, SokuSyohi 17 and Hosei 0.7: Int((24 + 4.8 - 17) * 0.7 / 2)
+                        ' + 1 = Int(4.13) + 1 = 5, which the clamp raises to 10. Lower ekokyu adds
                         ' length, because the (100 - ekokyu) / 100 share of the base is added on
                         ' top.
-                        eready.Width = Int(((15 * k6) + ((15 * k6) * ((100 - (Val(ekokyu.Text))) / 100)) - Exp3) * Exp4 / 2) + 1
+                        eready.Width = Int(((15 * k6) + ((15 * k6) * ((100 - (Val(ekokyu.Text))) / 100)) - SokuSyohi) * Hosei / 2) + 1
                         If eready.Width < 10 Then eready.Width = 10
                         If eready.Width > 30 Then eready.Width = 30
                         ' This keeps the two bars from ever being the same length, so a tie
@@ -2215,26 +2217,27 @@ Partial Public Class battle
                         ' 31.
                         If ready.Width = eready.Width Then eready.Width = eready.Width + 1
                     Else
-                        ' Int wraps only the bracket before the Exp4 factor, so the product can be
-                        ' fractional. Width is an Integer, so the value is rounded when it is
-                        ' stored (ties go to even). For example, with k6 = 1.6, ekokyu 80, Exp3 17
-                        ' and Exp4 0.7: Int(24 + 4.8 - 17) = 11, then 11 * 0.7 + 1 = 8.7, which is
+                        ' Int wraps only the bracket before the Hosei factor, so the product can be
+                        ' fractional. Width is an Integer, so the value is rounded when it is stored
+                        ' (ties go to even). For example, with k6 = 1.6, ekokyu 80, SokuSyohi 17 and
+                        ' Hosei 0.7: Int(24 + 4.8 - 17) = 11, then 11 * 0.7 + 1 = 8.7, which is
                         ' stored as 9.
-                        eready.Width = Int((15 * k6) + ((15 * k6) * ((100 - (Val(ekokyu.Text))) / 100)) - Exp3) * Exp4 + 1
+                        eready.Width = Int((15 * k6) + ((15 * k6) * ((100 - (Val(ekokyu.Text))) / 100)) - SokuSyohi) * Hosei + 1
                         If eready.Width < 5 Then eready.Width = 5
                         If eready.Width > 20 Then eready.Width = 20
                         If ready.Width = eready.Width Then eready.Width = eready.Width + 1
                     End If
                 Case "強横斬", "強縦斬", "強刺突", "強フェイク", "加速斬（横）", "加速斬（縦）", "超強撃（縦）", "急所突き", "一閃（強縦）"
-                    ' Strong actions get 30% more length than weak ones before Exp3 and Exp4 are
-                    ' applied.
-                    k6 = k2 * 1.3
+                    ' Strong actions get 30% more length than weak ones before SokuSyohi and Hosei
+                    ' are applied.
+                    k6 = WeightEffect * 1.3
                     If EHumiB = True Then
-                        ' The strong list multiplies the whole base by k6 (already times 1.3)
-                        ' before subtracting Exp3. With k2 = 1.6, ekokyu 80, Exp3 17 and Exp4 0.7:
-                        ' 18 * 2.08 = 37.44, minus 17 is 20.44, times 0.7 and halved is 7.15, so
-                        ' Int gives 7 and adding 1 gives 8. The clamp then raises this to 15.
-                        eready.Width = Int(((15 + ((15) * ((100 - (Val(ekokyu.Text))) / 100))) * k6 - Exp3) * Exp4 / 2) + 1
+                        ' The strong list multiplies the whole base by k6 (already times 1.3) before
+                        ' subtracting SokuSyohi. With WeightEffect = 1.6, ekokyu 80, SokuSyohi 17
+                        ' and Hosei 0.7: 18 * 2.08 = 37.44, minus 17 is 20.44, times 0.7 and halved
+                        ' is 7.15, so Int gives 7 and adding 1 gives 8. The clamp then raises this
+                        ' to 15.
+                        eready.Width = Int(((15 + ((15) * ((100 - (Val(ekokyu.Text))) / 100))) * k6 - SokuSyohi) * Hosei / 2) + 1
                         If eready.Width < 15 Then eready.Width = 15
                         If eready.Width > 40 Then eready.Width = 40
                         If ready.Width = eready.Width Then eready.Width = eready.Width + 1
@@ -2242,17 +2245,17 @@ Partial Public Class battle
                         ' Int wraps only the bracket here as well. With the same numbers:
                         ' Int(37.44 - 17) = 20, then 20 * 0.7 + 1 = 15, which is already within
                         ' the 8 to 30 clamp.
-                        eready.Width = Int((15 + ((15) * ((100 - (Val(ekokyu.Text))) / 100))) * k6 - Exp3) * Exp4 + 1
+                        eready.Width = Int((15 + ((15) * ((100 - (Val(ekokyu.Text))) / 100))) * k6 - SokuSyohi) * Hosei + 1
                         If eready.Width < 8 Then eready.Width = 8
                         If eready.Width > 30 Then eready.Width = 30
                         If ready.Width = eready.Width Then eready.Width = eready.Width + 1
                     End If
                 Case "踏み込み"
-                    ' Exp4 is reused here as a ratio, so for a step it no longer holds the
+                    ' Hosei is reused here as a ratio, so for a step it no longer holds the
                     ' erengeki factor. A larger ESyun relative to Syun gives a shorter step bar.
                     ' For example, a ratio of 0.8 gives 10, 1.5 gives 4, and 2.5 gives 1.
-                    Exp4 = ESyun / Syun
-                    Select Case Exp4
+                    Hosei = ESyun / Syun
+                    Select Case Hosei
                         Case Is < 1
                             k3 = 10
                         Case Is <= 1.3
@@ -2275,16 +2278,16 @@ Partial Public Class battle
                     EYkaihi = False
                     ETkaihi = False
                     EBack = False
-                    ' Every announcement also sets AIChenge and stops Timer. Keep the three
+                    ' Every announcement also sets AIChange and stops Timer. Keep the three
                     ' together wherever a stance is logged.
                     help.Text = enamae.Text & "は弱攻撃の構え！" & vbCrLf & help.Text
-                    AIChenge = True
+                    AIChange = True
                     Timer.Enabled = False
                 Case "飛び退き"
                     ' This uses the same ratio as the forward step but with finer bands. For
                     ' example, a ratio of 1.5 gives 7, and 3 gives 2.
-                    Exp4 = ESyun / Syun
-                    Select Case Exp4
+                    Hosei = ESyun / Syun
+                    Select Case Hosei
                         Case Is < 1
                             k4 = 10
                         Case Is <= 1.2
@@ -2317,7 +2320,7 @@ Partial Public Class battle
                     ' 飛び退き is the only action that sets EBack to True. 踏み込み sets it to False.
                     EBack = True
                     help.Text = enamae.Text & "は弱攻撃の構え！" & vbCrLf & help.Text
-                    AIChenge = True
+                    AIChange = True
                     Timer.Enabled = False
             End Select
             ' Only a non-zero width is coloured cyan and shown. Dodges, parries, guards and 闘気開放
@@ -2336,11 +2339,11 @@ Partial Public Class battle
             Select Case EBtn
                 Case "弱横斬", "弱縦斬", "弱刺突", "弱フェイク", "チャージ", "蹴り上げ", "かち上げ", "前蹴り", "ブン投げる", "気合（特フェイク）"
                     help.Text = enamae.Text & "は弱攻撃の構え！" & vbCrLf & help.Text
-                    AIChenge = True
+                    AIChange = True
                     Timer.Enabled = False
                 Case "強横斬", "強縦斬", "強刺突", "強フェイク", "加速斬（横）", "加速斬（縦）", "超強撃（縦）", "急所突き", "抜刀フェイク", "一閃（強縦）", "抜刀（強横）", "抜刀（強縦）", "体落とし"
                     help.Text = enamae.Text & "は強攻撃の構え！" & vbCrLf & help.Text
-                    AIChenge = True
+                    AIChange = True
                     Timer.Enabled = False
             End Select
         End If

@@ -36,8 +36,8 @@ Partial Public Class battle
     Dim Slip As Boolean = False
     ''' <summary>
     ''' A Byte holds only 0 to 255. With VB's default overflow checking, going below 0 or above 255
-    ''' throws an OverflowException instead of wrapping. The same applies to C, EAir, I, J, M, N,
-    ''' Syohi and ESyohi.
+    ''' throws an OverflowException instead of wrapping. The same applies to C, EAir,
+    ''' SyohiZumi, ToukiNokori, ESyohiZumi, EToukiNokori, Syohi and ESyohi.
     ''' </summary>
     Dim Air As Byte = 0
     Dim SwayMiss As Boolean = False
@@ -69,12 +69,12 @@ Partial Public Class battle
     Dim EParii As Boolean = False
     Dim EBattou As Boolean = False
     Dim EGado As Boolean = False
-    Dim AIChenge As Boolean = False
+    Dim AIChange As Boolean = False
 
-    Dim I As Byte = 0
-    Dim J As Byte = 0
-    Dim M As Byte = 0
-    Dim N As Byte = 0
+    Dim SyohiZumi As Byte = 0
+    Dim ToukiNokori As Byte = 0
+    Dim ESyohiZumi As Byte = 0
+    Dim EToukiNokori As Byte = 0
     Public Hpwariai As Integer = 0
     Public EHpwariai As Integer = 0
 
