@@ -1,5 +1,4 @@
 Partial Public Class battle
-    Inherits System.Windows.Forms.Form
 
     Private Sub wait_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles wait.Tick
         If CBoost = False Then

@@ -1,5 +1,4 @@
 Partial Class battle
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -1,5 +1,4 @@
 Partial Public Class battle
-    Inherits System.Windows.Forms.Form
 
     Private Sub jyoko_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles jyoko.Click, kyoko.Click, jtate.Click, ktate.Click, jsitotu.Click, ksitotu.Click, jfeiku.Click, kfeiku.Click, toku3.Click, toku4.Click, toku2.Click, toku1.Click
         Btn = sender

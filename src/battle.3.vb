@@ -1,5 +1,4 @@
 Partial Public Class battle
-    Inherits System.Windows.Forms.Form
 
     'プレイヤー変数
     'ボタンの名前(プレイヤー用)

@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Partial Public Class battle
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Decides the enemy's next action and returns its name as a string. The function has no As

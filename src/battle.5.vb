@@ -1,5 +1,4 @@
 Partial Public Class battle
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' The player's attack as it lands, called from Timer_Tick when the player's bar runs out. It

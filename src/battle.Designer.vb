@@ -1,5 +1,4 @@
 Partial Class battle
-    Inherits System.Windows.Forms.Form
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  

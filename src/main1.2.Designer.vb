@@ -1,5 +1,4 @@
 Partial Class main1
-    Inherits System.Windows.Forms.Form
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
     'Windows フォーム デザイナを使用して変更できます。  コード エディタを使って変更しないでください。

@@ -3,7 +3,6 @@ Imports System.IO
 Imports System.Text
 
 Partial Public Class main1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Ten menu buttons share this handler, and the branch is chosen by the clicked button's

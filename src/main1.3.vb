@@ -1,5 +1,4 @@
 Partial Public Class main1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' One handler serves all ten menu labels, so every label must also appear in the MouseMove

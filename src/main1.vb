@@ -1,5 +1,4 @@
 Partial Public Class main1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Runs once per form instance, before the form is first shown, so the three data sets are
