@@ -155,8 +155,8 @@ Module Module1
     End Sub
     ''' <summary>
     ''' Fills all six Sozai slots, 0 to 5. Unlike the ore table, Genkai and SWeight here are
-    ''' fractional or negative for some entries, so these values are not limited to positive or
-    ''' whole amounts.
+    ''' negative for some entries, and SWeight is fractional, so these values are not limited to
+    ''' positive or whole amounts.
     ''' </summary>
     Public Sub SubStoneSet(ByVal sozai() As SubStone)
         sozai(0).Name = "鉄くず"
@@ -208,8 +208,8 @@ Module Module1
 
     End Structure
     ''' <summary>
-    ''' Same fields as Stone without Housyutu. The SubStoneSet values put fractional and negative
-    ''' numbers in both Genkai and SWeight.
+    ''' Same fields as Stone without Housyutu. The SubStoneSet values put negative numbers in
+    ''' both Genkai and SWeight, and fractions in SWeight.
     ''' </summary>
     Public Structure SubStone
         Dim Name As String

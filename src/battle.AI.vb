@@ -1291,9 +1291,10 @@ Partial Public Class battle
                                                 AI = "伏せ"
                                                 EHkaihi = True
                                             Case 2
-                                                ' This table is reached away from 近. Cases 2 to 4
+                                                ' This table is reached away from 近. Cases 2 and 3
                                                 ' back off unless at 遠, where the ElseIf always
-                                                ' holds and the enemy moves in.
+                                                ' holds and the enemy moves in; case 4 steps in
+                                                ' except at 接.
                                                 If maai.Text <> "遠" Then
                                                     AI = "飛び退き"
                                                 ElseIf maai.Text <> "接" Then
@@ -1396,8 +1397,7 @@ Partial Public Class battle
                             Else
                                 If ready.Width <= 20 Then
                                     If maai.Text = "近" Then
-                                        ' This is the only table that picks パリィ and sets EParii:
-                                        ' 43 in 95 draws at 近.
+                                        ' At 近, 43 in 95 draws pick パリィ and set EParii.
                                         k = Int(Rnd() * 95) + 1
                                         Select Case k
                                             Case 1 To 43

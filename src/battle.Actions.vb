@@ -173,8 +173,8 @@ Partial Public Class battle
                         Back = False
                         Syohi = 5
                         help.Text = namae.Text + "は飛び退いた！" + vbCrLf + help.Text
-                    ' If the opponent's bar is still running, Counter stops the opponent's move in
-                    ' the later part of this same tick.
+                    ' If the opponent's bar is still running, Counter holds back the opponent's move
+                    ' on later ticks.
                     Case "弱横斬", "弱縦斬", "強横斬", "強縦斬", "弱刺突", "強刺突", "加速斬" + vbCrLf + "（横）", "加速斬" + vbCrLf + "（縦）", "超強撃" + vbCrLf + "（縦）", "チャージ", "蹴り上げ", "急所突き", "抜刀（強縦）", "抜刀（強横）", "体落とし", "かち上げ", "一閃（強縦）", "前蹴り", "ブン投げる" '反撃取
                         If eready.Width >= 1 Then
                             Counter = True

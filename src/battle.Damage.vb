@@ -22,7 +22,7 @@ Partial Public Class battle
         ' Damage to the enemy: half of weapon power plus strength, times strength against the
         ' enemy's 体力 (1/2 when they are equal), times breath (1 at 100, 1/3 at 0), and 1.5 times
         ' for a strong attack. WAp 90 and Kin 100 against ETai 100 at full breath give
-        ' 190 / 2 * 0.5 = 47, about a quarter of that enemy's 200 HP.
+        ' 190 / 2 * 0.5 = 47.5, returned as 48, about a quarter of that enemy's 200 HP.
         Dim Dmg As Double = (WAp + Kin) / 2 * Kin / (Kin + ETai) * (kokyu + 50) / 150
         If Syohiryo(Waza) = 20 Then Dmg = Dmg * 1.5
         ' Each boost makes its own kind of hit critical: every hit, a counter, or a hit in a combo.

@@ -73,8 +73,8 @@ Public Class kaji1
     ''' </summary>
     Private Sub Kitaeru(ByVal ondo As Integer)
         ' Attack per 100 hardness and base weight of each type, in the order of syurui: 短刀 手斧
-        ' 槍 細剣 長剣 刀 薙刀 太刀 大剣 大斧. With 鉄鉱石 at 1500度 they give the 四季折々 beginner
-        ' weapons (短刀 180 at 1.3, 大斧 495 at 5).
+        ' 槍 細剣 長剣 刀 薙刀 太刀 大剣 大斧. With 鉄鉱石 at 1500度 the attack comes near the 四季折々
+        ' beginner weapons (短刀 180, 大斧 495); 1.3 and 5 are their base weights.
         Dim bairitu() As Integer = {12, 21, 17, 14, 18, 17, 21, 26, 28, 33}
         Dim kihon() As Double = {1.3, 2.1, 2.0, 1.7, 3.0, 2.8, 3.5, 4.0, 4.3, 5.0}
         Dim k As Integer
@@ -94,7 +94,7 @@ Public Class kaji1
         Dim kougeki As Long = Math.Min(Int(hikidasi * bairitu(syurui.SelectedIndex) / 100), 10000)
         ' Weight: the type's base plus a fifth of the ore and materials' weight (sumW).
         Dim omosa As Double = Math.Round(Math.Min(Math.Max(kihon(syurui.SelectedIndex) + Val(sumW.Text) * 0.2, 1), 11), 2)
-        ' Durability 5 to 20: a harder ore lasts longer, an underheated one less.
+        ' Durability 5 to 19: a harder ore lasts longer, an underheated one less.
         Dim taikyu As Integer = 5 + Int(15 * (hikidasi / kodo) * KGenkai / (KGenkai + 10000))
         kansei.kou.Text = kougeki
         kansei.Komosa.Text = omosa

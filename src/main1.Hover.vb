@@ -42,8 +42,8 @@ Partial Public Class main1
     End Sub
 
     ''' <summary>
-    ''' This runs whenever the pointer moves over the form's background, so the stats and upkeep
-    ''' shown are refreshed only by mouse movement, not when the values change.
+    ''' This runs whenever the pointer moves over the form's background and refreshes the stats
+    ''' and upkeep shown; kansei and kakutyo also write them when the values change.
     ''' </summary>
     Private Sub main_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         help.Text = "メインメニューです。左側のメニューから実行したいコマンドを選択してください。"

@@ -48,7 +48,7 @@ Public Class result
             Rtuki.Text = main1.tuki.Text
             Rsyu.Text = main1.syu.Text
             iji.Text = main1.ijihi.Text
-            ' These show values from before this week; main1 is only changed in ok_Click.
+            ' These show values from before this week; main1's funds and fame change only in ok_Click.
             Rsikin.Text = main1.sikin.Text
             Rtimeido.Text = main1.timeido.Text
             hanbai.Text = 0

@@ -4,8 +4,8 @@
 ''' </summary>
 Public Class saikutu1
     ''' <summary>
-    ''' Btn holds whichever label raised the latest event. Every handler overwrites it, so it keeps
-    ''' no state between events.
+    ''' Btn holds whichever label raised the latest event. Every label handler overwrites it, so it
+    ''' keeps no state between events.
     ''' </summary>
     Dim Btn As Label
 

@@ -282,7 +282,8 @@ Public Class siki
     End Sub
 
     ''' <summary>
-    ''' Each tier label clears the list and loads its ten names. The order added is the order shown.
+    ''' Each tier label clears the list and loads its names, ten a tier; ワークス loads what is unlocked
+    ''' and leaves the list as it was when nothing is. The order added is the order shown.
     ''' </summary>
     Private Sub begin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles begin.Click, EX.Click, ST.Click, WRX.Click
         Btn = sender
@@ -394,8 +395,7 @@ Public Class siki
                 Buki(bangou).WNO = 0
                 ' Rating is durability times ten, for example 5 gives 50 and 20 gives 200.
                 Buki(bangou).Hyouka = Val(STaikyu.Text) * 10
-                ' Only slots 0 to 15 have matching labels on bukiko1. A higher slot number fills
-                ' Buki but changes no label.
+                ' Each slot, 0 to 15, has its label on bukiko1.
                 Select Case bangou
                     Case 0
                         bukiko1.buki0.Text = Buki(bangou).Name
