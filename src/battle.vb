@@ -96,8 +96,8 @@ Partial Public Class battle
     Public EWAp As Integer = 100
 
     ''' <summary>
-    ''' InitializeComponent must run first, because every control field above is Nothing until it
-    ''' has run.
+    ''' InitializeComponent must run first, because every control field
+    ''' (battle.Controls.Designer.vb) is Nothing until it has run.
     ''' </summary>
     Public Sub New()
         InitializeComponent()
