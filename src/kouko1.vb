@@ -42,8 +42,9 @@ Public Class kouko1
     ''' the drop target.
     ''' </summary>
     Private Sub kou0_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles kou0.DragDrop, kou1.DragDrop, kou2.DragDrop, kou3.DragDrop, kou4.DragDrop, kou5.DragDrop, kou6.DragDrop, kou7.DragDrop, kou8.DragDrop, kou9.DragDrop, kou10.DragDrop, kou11.DragDrop, kou12.DragDrop, kou13.DragDrop, kou14.DragDrop, kou15.DragDrop
-        ' Skips labels emptied by discarding, and drops that do not carry the held label's text.
-        If Btn IsNot Nothing AndAlso Btn.Text <> "" AndAlso e.Data.GetData(GetType(String)) = Btn.Text Then
+        ' Skips labels emptied by discarding, and drops that carry other text than the held label's
+        ' (a click's drop carries no data under Mono).
+        If Btn IsNot Nothing AndAlso Btn.Text <> "" AndAlso (e.Data Is Nothing OrElse e.Data.GetData(GetType(String)) = Btn.Text) Then
             kaji1.mainstone.Text = Btn.Text
             ' The plain and rare forms of each ore share the weight of one Kouseki entry. Text
             ' matching no case leaves MW unchanged.

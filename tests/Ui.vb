@@ -29,9 +29,9 @@ Module Ui
         Drop(target, source.Text)
     End Sub
 
-    ''' <summary>Drops text on a control, as a drag from another program does.</summary>
+    ''' <summary>Drops text on a control, as a drag from another program does; Nothing drops no data, as a click does under Mono.</summary>
     Sub Drop(target As Control, text As String)
-        Raise(target, "OnDragDrop", New DragEventArgs(New DataObject(text), 0, 1, 1, DragDropEffects.Move, DragDropEffects.Move))
+        Raise(target, "OnDragDrop", New DragEventArgs(If(text Is Nothing, Nothing, New DataObject(text)), 0, 1, 1, DragDropEffects.Move, DragDropEffects.Move))
     End Sub
 
     ''' <summary>
