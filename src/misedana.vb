@@ -1,9 +1,9 @@
 Public Class misedana
 
     ''' <summary>
-    ''' Set only by the weapon labels' MouseDown handler and read by the discard label's DragDrop.
-    ''' DoDragDrop blocks until that drag ends, so a drop on the discard label sees the label that
-    ''' started the same drag; after it, Btn is Nothing, so a drop from elsewhere discards nothing.
+    ''' Set only by the weapon labels' MouseDown handler and read by the discard label's DragDrop,
+    ''' so it always holds the last label pressed. Under Mono a drag's drop can arrive after
+    ''' DoDragDrop returns, so the drop is matched by the text it carries, not by clearing Btn.
     ''' </summary>
     Private Btn As System.Windows.Forms.Label
 
@@ -278,7 +278,7 @@ Public Class misedana
 
     Private Sub poi_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop
         'オブジェクト内にドロップされた時の処理
-        If Btn IsNot Nothing AndAlso Btn.Text <> "" Then
+        If Btn IsNot Nothing AndAlso Btn.Text <> "" AndAlso e.Data.GetData(GetType(String)) = Btn.Text Then
             ' Matches the control's Name string, so each case must equal the Name the designer
             ' assigns. A renamed label would fall through every case and nothing would be
             ' discarded.
@@ -381,7 +381,6 @@ Public Class misedana
         Btn = sender
         'クリックされた時の処理
         Btn.DoDragDrop(Btn.Text, DragDropEffects.Move)
-        Btn = Nothing
     End Sub
 
     ''' <summary>

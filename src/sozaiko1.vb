@@ -26,8 +26,8 @@ Public Class sozaiko1
 
     Private Sub poi_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragDrop
         ' A material is discarded only when it is in neither forge slot. Clearing both the name
-        ' and count labels empties the row. Btn2 is Nothing outside a drag from a material label.
-        If Btn2 IsNot Nothing AndAlso kaji1.sub1.Text <> Btn.Text Then
+        ' and count labels empties the row. Only a drop carrying the held label's text is its drag.
+        If Btn2 IsNot Nothing AndAlso e.Data.GetData(GetType(String)) = Btn.Text AndAlso kaji1.sub1.Text <> Btn.Text Then
             If kaji1.sub2.Text <> Btn.Text Then
                 Btn.Text = ""
                 Btn2.Text = ""
@@ -37,8 +37,9 @@ Public Class sozaiko1
 
     Private Sub so0_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles so0.DragDrop, so1.DragDrop, so2.DragDrop, so3.DragDrop, so4.DragDrop, so5.DragDrop, so6.DragDrop, so7.DragDrop, so8.DragDrop, so9.DragDrop, so10.DragDrop, so11.DragDrop, so12.DragDrop, so13.DragDrop, so14.DragDrop, so15.DragDrop
         '最初から捨ててドラッグは条件で省ける
-        ' Btn2 is Nothing outside a drag from a material label, so a drop from elsewhere is ignored.
-        If Btn2 Is Nothing Then Exit Sub
+        ' A drop that carries other text than the held label's comes from elsewhere and is ignored
+        ' (a click's drop carries no data under Mono).
+        If Btn2 Is Nothing OrElse (e.Data IsNot Nothing AndAlso e.Data.GetData(GetType(String)) <> Btn.Text) Then Exit Sub
         If Btn.Text <> "" AndAlso kaji1.sub1.Text <> Btn.Text AndAlso kaji1.sub2.Text <> Btn.Text Then
             Dim P As Integer
             ' SSub 0 fills the first forge slot and 1 fills the second. Any other value also fills
@@ -125,10 +126,9 @@ Public Class sozaiko1
             Case "so15"
                 Btn2 = ko15
         End Select
-        ' The drop handlers read Btn and Btn2, which this handler sets, rather than the dragged
-        ' data. Btn2 must be assigned before the drag starts, and is cleared once it ends.
+        ' The drop handlers read Btn and Btn2, which this handler sets, and take the dragged data
+        ' only to match it with Btn's text. Btn2 must be assigned before the drag starts.
         Btn.DoDragDrop(Btn.Text, DragDropEffects.Move)  'DoDragDropでデータの移動　文字列を引数指定で移動
-        Btn2 = Nothing
     End Sub
 
     Private Sub poi_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles poi.DragEnter

@@ -5,12 +5,13 @@ Public Class ForgeTests
         Fm.sozaiko1.so0.Text = material
         Fm.sozaiko1.ko0.Text = "5"
         Click(Fm.kaji1.stonesel)
-        ' A click on the ore ends as a drop on itself that carries no data.
+        ' A click on the ore or the material ends as a drop on itself that carries no data.
         Hover(Fm.kouko1.kou0)
         Drop(Fm.kouko1.kou0, Nothing)
         Click(Fm.kaji1.sub1sel)
         Hold(Fm.sozaiko1, "Btn2", Fm.sozaiko1.ko0)
-        Drag(Fm.sozaiko1.so0, Fm.sozaiko1.so0)
+        Hover(Fm.sozaiko1.so0)
+        Drop(Fm.sozaiko1.so0, Nothing)
         Fm.kaji1.s1ko.Text = count
     End Sub
 
